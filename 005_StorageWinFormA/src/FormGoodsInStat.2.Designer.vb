@@ -1,0 +1,4 @@
+Partial Class FormGoodsInStat
+    Inherits StorageCommonA.FormCss
+
+End Class
