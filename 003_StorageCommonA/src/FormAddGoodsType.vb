@@ -4,7 +4,7 @@ Imports StorageBusniessFacadeA
 Public Class FormAddGoodsType
     Inherits FormCss
 #Region "变量定义"
-    Dim bf As New StorageBusniessFacadeA.GoodsTypeBF
+    Dim bf As New StorageCommonA.GoodsTypeBF
 #End Region
 #Region "系统方法"
     Private Sub FormAddGoodsType_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -43,7 +43,7 @@ Public Class FormAddGoodsType
     End Sub
     Private Sub B_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Save.Click
         Try
-            Dim bf As New StorageBusniessFacadeA.GoodsTypeBF
+            Dim bf As New StorageCommonA.GoodsTypeBF
             ID = t_id.Text
             Dim TypeNo, TypeName1, TypeName2, IsProduceDate, LimitsNum, State As String
             TypeNo = T_TypeNo.Text

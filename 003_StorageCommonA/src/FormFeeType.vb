@@ -45,6 +45,6 @@ Public Class FormFeeType
 
     Private Sub B_Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Clear.Click
         ' Clears only the input group; the record ID is kept.
-        FormCss.ClearControl(Me.GroupBox1)
+        ClearControl(Me.GroupBox1)
     End Sub
 End Class

@@ -85,7 +85,7 @@ Public Class FormCheckManage
         Try
             tb = Me.t_CheckPerson
             Dim setFrm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "人员")
-            setFrm.obj = Me
+            setFrm.a = Me
             setFrm.ShowDialog()
         Catch ex As Exception
             MsgBox(Err.Description)

@@ -145,7 +145,7 @@ Public Class FormFeeSearch
 
     Private Sub B_Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Clear.Click
         ' B_FeeType is added to the form itself, not to GroupBox1.
-        FormCss.ClearControl(GroupBox1)
+        StorageCommonA.FormCss.ClearControl(GroupBox1)
     End Sub
     Private Sub B_FeeType_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles B_FeeType.ButtonClick
         Try
@@ -153,7 +153,7 @@ Public Class FormFeeSearch
             ' open. Every picker handler below follows the same order.
             tb = B_FeeType
             Dim obj As New StorageCommonA.Base(PublicInfo.DTFeeTypeInfo, "FeeType", "viewFeeType", "StorageCommonA.FormFeeType", "1", "", 1, 2, "费用类型")
-            obj.ff = Me
+            obj.a = Me
             obj.ShowDialog()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -163,7 +163,7 @@ Public Class FormFeeSearch
         Try
             tb = t_AuditingPerson
             Dim obj As New StorageCommonA.Base(PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
-            obj.ff = Me
+            obj.a = Me
             obj.ShowDialog()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -173,7 +173,7 @@ Public Class FormFeeSearch
         Try
             tb = t_checkPerson
             Dim obj As New StorageCommonA.Base(PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
-            obj.ff = Me
+            obj.a = Me
             obj.ShowDialog()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -183,7 +183,7 @@ Public Class FormFeeSearch
         Try
             tb = t_signPerson
             Dim obj As New StorageCommonA.Base(PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
-            obj.ff = Me
+            obj.a = Me
             obj.ShowDialog()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -193,7 +193,7 @@ Public Class FormFeeSearch
         Try
             tb = t_overperson
             Dim obj As New StorageCommonA.Base(PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
-            obj.ff = Me
+            obj.a = Me
             obj.ShowDialog()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -203,7 +203,7 @@ Public Class FormFeeSearch
         Try
             tb = B_FeeObject
             Dim obj As New StorageCommonA.Base(PublicInfo.DTCustomerInfo, "Customer", "viewCustomer", "StorageCommonA.FormAddCustomer", "2", "", 4, 3, "货主")
-            obj.ff = Me
+            obj.a = Me
             obj.ShowDialog()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -213,7 +213,7 @@ Public Class FormFeeSearch
         Try
             tb = B_InputPerson
             Dim obj As New StorageCommonA.Base(PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
-            obj.ff = Me
+            obj.a = Me
             obj.ShowDialog()
         Catch ex As Exception
             MsgBox(Err.Description)

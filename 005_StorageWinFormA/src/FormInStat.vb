@@ -104,8 +104,8 @@ Public Class FormInStat
 
 
     Private Sub B_clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_clear.Click
-        FormCss.ClearControl(GroupBox1)
-        FormCss.ClearControl(GroupBox5)
+        StorageCommonA.FormCss.ClearControl(GroupBox1)
+        StorageCommonA.FormCss.ClearControl(GroupBox5)
         Dim dt As New DataTable
         DataGrid1.DataSource = dt
         dt.Dispose()

@@ -273,18 +273,6 @@ Partial Public Class FormInfoSearch
         End Try
     End Sub
 
-    Private Sub B_InPerson_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
-        Try
-
-            tb = Me.B_InPerson
-            Dim tempForm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
-            tempForm.a = Me
-            tempForm.ShowDialog()
-        Catch ex As Exception
-            MsgBox(Err.Description)
-        End Try
-    End Sub
-
     Private Sub B_GoodsType_ButtonClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles B_GoodsType.ButtonClick
         Try
             tb = Me.B_GoodsType

@@ -87,7 +87,7 @@ Public Class FormOutUpLoad : Inherits FormCss
     End Sub
 
     Private Sub b_clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_clear.Click
-        FormCss.ClearControl(Me.GroupBox1)
+        StorageCommonA.FormCss.ClearControl(Me.GroupBox1)
         Dim dt As New DataTable
         Me.DG.DataSource = dt
         Me.T_total.Text = ""

@@ -53,7 +53,7 @@ Partial Public Class FormWarningInfo
 
     '清空
     Private Sub B_Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Clear.Click
-        Call FormCss.ClearControl(GroupBox1)
+        Call StorageCommonA.FormCss.ClearControl(GroupBox1)
 
         Dim objdata As New DataTable
 

@@ -114,7 +114,7 @@ Public Class FormDepotInfo
     Private Sub b_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_del.Click
         Try
 
-            Dim DBOPA As New DataAccessB.DBOPA
+            Dim DBOPA As New DBOP.DBOPA
             ' This is a soft delete: the row stays and is flagged isdel=1. Val and CLng make the
             ' id numeric, so an empty l_id gives 0.
             DBOPA.Update("update depotinfo set isdel=1 where id=" & CLng(Val(Me.l_id.Text)) & "")

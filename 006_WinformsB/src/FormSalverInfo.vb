@@ -101,7 +101,7 @@ Partial Public Class FormSalverInfo
 
     Private Sub b_del_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_del.Click
         Try
-            Dim ps As New DataAccessB.DBOPA
+            Dim ps As New DBOP.DBOPA
             ' Soft delete: the row is kept and only flagged.
             ps.Update("update Salverinfo set isdel=1 where id=" & l_id.Text & "")
             MsgBox("删除成功！")

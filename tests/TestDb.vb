@@ -1,0 +1,14 @@
+Imports System.IO
+
+' Points STORAGE_DB at a fresh database, which the DBOP stand-in makes from Storage.sql.
+Public Class TestDb
+    Public Shared Function Fresh() As String
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "storage-test-" & Guid.NewGuid().ToString("N") & ".db")
+        Environment.SetEnvironmentVariable("STORAGE_DB", path)
+        Return path
+    End Function
+
+    Public Shared Function Query(ByVal sql As String) As DataTable
+        Return New DBOP.DBOPA().search(sql).Tables(0)
+    End Function
+End Class
