@@ -6,10 +6,16 @@ Public Class Dialogs
     Implements IDisposable
     Public ReadOnly Texts As New List(Of String)
     Public Answer As DialogResult
+    ' Called once for each other form that opens while this is active (e.g. a modal picker).
+    Public OnForm As Action(Of Form)
+    Private ReadOnly Seen As New HashSet(Of Form)
     Private WithEvents Ticker As New Timer With {.Interval = 50}
 
     Public Sub New(Optional ByVal answer As DialogResult = DialogResult.Yes)
         Me.Answer = answer
+        For Each f As Form In Application.OpenForms
+            Seen.Add(f)
+        Next
         Ticker.Start()
     End Sub
 
@@ -18,6 +24,8 @@ Public Class Dialogs
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Texts.Add(Trim(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))))
                 f.DialogResult = Answer
+            ElseIf OnForm IsNot Nothing AndAlso f.Visible AndAlso Seen.Add(f) Then
+                OnForm(f)
             End If
         Next
     End Sub

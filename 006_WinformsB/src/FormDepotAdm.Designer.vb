@@ -81,7 +81,6 @@ Partial Class FormDepotAdm
         'LB_Salver
         '
         Me.LB_Salver.ContextMenu = Me.CM_Salver
-        Me.LB_Salver.ItemHeight = 12
         Me.LB_Salver.Location = New System.Drawing.Point(8, 40)
         Me.LB_Salver.Name = "LB_Salver"
         Me.LB_Salver.Size = New System.Drawing.Size(150, 292)

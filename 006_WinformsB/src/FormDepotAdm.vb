@@ -50,7 +50,9 @@ Public Class FormDepotAdm
             lb.ContextMenu = CM_Depot
             If dr("DepotNo") = selNo Then SelectDepot(lb)
         Next
-        For Each dr In dtArea.Rows
+        ' Newer areas lie above older ones.
+        For i As Integer = dtArea.Rows.Count - 1 To 0 Step -1
+            dr = dtArea.Rows(i)
             Dim c As Color = Color.FromName(dr("color"))
             If Not c.IsKnownColor Then c = Color.LightYellow
             AddBox(dr, dr("areaName"), dr("x"), dr("y"), dr("width"), dr("length"), c)

@@ -34,6 +34,8 @@ Namespace XtraEditors
         Public Sub New()
             MyBase.New()
             _properties = CreateProperties()
+            ' White also when read-only, as the DevExpress editors are.
+            BackColor = SystemColors.Window
         End Sub
 
         Friend Overridable Function CreateProperties() As RepositoryItemTextEdit
@@ -173,7 +175,7 @@ Namespace XtraEditors
 
     Public Class DateEdit
         Inherits PopupBaseEdit
-        Private popup As ToolStripDropDown
+        Private popup As ContextMenuStrip
         Private calendar As MonthCalendar
 
         Public Overrides Property Text() As String
@@ -211,7 +213,7 @@ Namespace XtraEditors
                 calendar = New MonthCalendar
                 calendar.MaxSelectionCount = 1
                 AddHandler calendar.DateSelected, AddressOf CalendarDateSelected
-                popup = New ToolStripDropDown
+                popup = New ContextMenuStrip
                 popup.Items.Add(New ToolStripControlHost(calendar))
                 popup.Items.Add("清除", Nothing, AddressOf ClearClick)
             End If
@@ -365,7 +367,7 @@ Namespace XtraEditors
             Me.button = button
             SetStyle(ControlStyles.Selectable, False)
             Dock = DockStyle.Right
-            Width = 17
+            Width = 14
             Cursor = Cursors.Default
         End Sub
 
