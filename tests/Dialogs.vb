@@ -24,7 +24,7 @@ Public Class Dialogs
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Texts.Add(Trim(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))))
                 f.DialogResult = Answer
-            ElseIf OnForm IsNot Nothing AndAlso f.Visible AndAlso Seen.Add(f) Then
+            ElseIf f.Visible AndAlso Seen.Add(f) AndAlso OnForm IsNot Nothing Then
                 OnForm(f)
             End If
         Next

@@ -413,6 +413,7 @@ Public Class FormFeeManage
     End Sub
 
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
+        sql1 = ""
         reshow()
     End Sub
 

@@ -144,8 +144,8 @@ Public Class FormFeeSearch
     End Sub
 
     Private Sub B_Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Clear.Click
-        ' B_FeeType is added to the form itself, not to GroupBox1.
-        StorageCommonA.FormCss.ClearControl(GroupBox1)
+        ' B_FeeType is added to the form itself, not to GroupBox1, so the whole form is cleared.
+        StorageCommonA.FormCss.ClearControl(Me)
     End Sub
     Private Sub B_FeeType_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles B_FeeType.ButtonClick
         Try

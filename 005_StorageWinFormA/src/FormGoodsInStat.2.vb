@@ -195,7 +195,7 @@ Partial Public Class FormGoodsInStat
                     Next
                     ' The ")" after str closes the group opened by the first order number. Without
                     ' it the ORs would bind looser than the other AND conditions.
-                    SQLstr = "select O.货主名称,G.货物名称,sum(O.件数) as 件数,sum(O.重量) as 重量,sum(O.体积) as 体积 from viewgoods as G ,viewOrder as O where G.订单编号=O.订单编号 and G.isdel=0 " & str & ") group by O.货主名称,G.货物名称"
+                    SQLstr = "select O.货主名称,G.货物名称,sum(G.件数) as 件数,sum(G.重量) as 重量,sum(G.体积) as 体积 from viewgoods as G ,viewOrder as O where G.订单编号=O.订单编号 and G.isdel=0 " & str & ") group by O.货主名称,G.货物名称"
                 Else
                     ' The owner has no orders: the grid and totals keep their previous contents.
                     MsgBox("无满足条件的货物信息")
@@ -204,7 +204,7 @@ Partial Public Class FormGoodsInStat
             Else
                 ' Joins goods to orders by order number, skips rows with isdel set, and sums
                 ' pieces, weight and volume per owner name and goods name.
-                SQLstr = "select O.货主名称,G.货物名称,sum(O.件数) as 件数,sum(O.重量) as 重量,sum(O.体积) as 体积 from viewgoods as G ,viewOrder as O where G.订单编号=O.订单编号 and G.isdel=0 " & str & " group by O.货主名称,G.货物名称"
+                SQLstr = "select O.货主名称,G.货物名称,sum(G.件数) as 件数,sum(G.重量) as 重量,sum(G.体积) as 体积 from viewgoods as G ,viewOrder as O where G.订单编号=O.订单编号 and G.isdel=0 " & str & " group by O.货主名称,G.货物名称"
             End If
 
 
