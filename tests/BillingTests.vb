@@ -190,6 +190,7 @@ Public Class BillingTests
         Assert.Equal({"取消审核，确定吗？", "取消审核成功！"}, Click(fm.B_NotAuditing))
         Assert.Equal({"已审核", "新录入", "审核退回"}, States())
         Assert.Equal("0 ", Db("AuditingFlag||' '||AuditingNo")(1))
+        Pick(1)
         Assert.Equal({"取消审核，确定吗？", "所选的帐单部分已经对帐或未生成帐单号或还未审核，本次取消审核退出！"}, Click(fm.B_NotAuditing))
     End Sub
 
@@ -204,12 +205,14 @@ Public Class BillingTests
         Assert.Equal({"确认对帐，确定吗？", "对帐成功！"}, Click(fm.B_Check))
         Assert.Equal({"已对帐", "已对帐", "新录入"}, States())
         Assert.Equal({"1 D1 管理员", "1 D1 管理员", "0  "}, Db("CheckFlag||' '||CheckNo||' '||CheckPerson"))
+        Pick(0, 1)
         Assert.Equal({"确认对帐，确定吗？", refused}, Click(fm.B_Check))
         Assert.Equal({"取消审核，确定吗？", "所选的帐单部分已经对帐或未生成帐单号或还未审核，本次取消审核退出！"}, Click(fm.B_NotAuditing))
         Pick(1)
         Assert.Equal({"取消对帐，确定吗？", "取消对帐成功！"}, Click(fm.B_NotCheck))
         Assert.Equal({"已对帐", "已审核", "新录入"}, States())
         Assert.Equal("0 ", Db("CheckFlag||' '||CheckNo")(1))
+        Pick(1)
         Assert.Equal({"取消对帐，确定吗？", "所选的帐单部分已经签字或未生成帐单号或还没对帐，请重新选择，本次取消对帐退出！"}, Click(fm.B_NotCheck))
     End Sub
 
