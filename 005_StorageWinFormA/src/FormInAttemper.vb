@@ -94,8 +94,8 @@ Public Class FormInAttemper
                     MsgBox("请重新选择取消调度，本次取消调度退出！")
                     Exit Sub
                 End If
-                '如果库存来源是初始化库存的话即返回到已入库检验状态否则返回到未入库状态
-                If mu.StrEqual(Me.DataGrid4, 19, "1") Then
+                '已入库检验过的货物返回到已入库检验状态否则返回到未入库状态
+                If mu.StrEqual(Me.DataGrid4, 20, "1") Then
 
                     ' The statement stops at "where id in", and mu.Update completes it from the
                     ' grid. Now() is written as text in the machine's regional date format. Quotes
@@ -164,7 +164,7 @@ Public Class FormInAttemper
             Me.T_Amount.Text = totalAmout_1
 
 
-            Dt1 = objOd.GoodsInfoview("id,货物状态,货物编号,货物名称,件数,重量,体积,长,宽,高,货物大类,货物小类", "and 委托号 ='" & Replace(OrderId, "'", "''") & "' and 调度状态=1 and 入库状态 = 0 ", "")
+            Dt1 = objOd.GoodsInfoview("id,货物状态,订单编号,委托号,货物编号,货物名称,托盘号,托盘名称,库位号,件数,重量,体积,包装方式,型号,货物大类,货物小类,调度状态,调度时间,调度人,调度号,入库检验状态", "and 委托号 ='" & Replace(OrderId, "'", "''") & "' and 调度状态=1 and 入库状态 = 0 ", "")
 
             Me.DataGrid4.DataSource = Dt1
             formatdg1 = New StorageBusniessFacadeA.FormGoodsDG(Me.DataGrid4)
@@ -175,9 +175,9 @@ Public Class FormInAttemper
                 For i = 0 To Dt1.Rows.Count - 1
                     Dim dgrow As DataRow
                     dgrow = Dt1.Rows(i)
-                    total_vol = total_vol + dgrow(6)
-                    total = total + dgrow(5)
-                    totalAmout = totalAmout + dgrow(4)
+                    total_vol = total_vol + dgrow(11)
+                    total = total + dgrow(10)
+                    totalAmout = totalAmout + dgrow(9)
                     dgrow = Nothing
                 Next
             End If
