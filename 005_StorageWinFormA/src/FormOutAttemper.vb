@@ -306,7 +306,7 @@ Public Class FormOutAttemper
                         ' even though the goods update above has already run.
                         PalletName = StorageDB.DepotInfoview("DepotName", "and DepotNo='" & PalletNo & "'", "").Rows(0)(0)
                         m = dtGoodsSortInfo.NewRow
-                        m(0) = dtSort.Rows(k)(7)
+                        m(0) = dtSort.Rows(k)(8)
                         m(1) = PalletNo
                         m(2) = PalletName
                         m(3) = DepotNo

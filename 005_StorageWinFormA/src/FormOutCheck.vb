@@ -166,11 +166,9 @@ Public Class FormOutCheck
                 End If
                 Dim f1 As New FormOutCheckDetail()
                 Dim i As Integer
-                ' These totals are Integer, so each sum is rounded back to a whole number on every
-                ' add. For example, weights 2.5 and 2.5 total 4.
-                Dim weight As Integer
-                Dim amount As Integer
-                Dim vol As Integer
+                Dim weight As Double
+                Dim amount As Double
+                Dim vol As Double
                 amount = 0
                 weight = 0
                 vol = 0

@@ -174,6 +174,10 @@ Public Class FormOutLoad
                     NewOrderNo = CheckForm.OrderNo
                     BillNo = CheckForm.BillNo
                 End If
+                ' Keeps only the chosen record, whose entry date, weight and volume set the fee.
+                For Each r As DataRow In containerdt.Select()
+                    If CStr(r(3)) <> BillNo Then containerdt.Rows.Remove(r)
+                Next
             End If
 
             tempdt = fo.Infoview("货主名称,计费方式", " and 订单编号 ='" + Replace(NewOrderNo, "'", "''") + "' ", "")
@@ -213,7 +217,7 @@ Public Class FormOutLoad
 
                 End If
                 If feeWayID = "按天数" Then
-                    stockdt = fd.Infoview("*", CStr(" and 编号='" & ratedt.Rows(0)(3) & "'"), " Order by 起始天数")
+                    stockdt = fd.Infoview("*", CStr(" 编号='" & ratedt.Rows(0)(3) & "'"), " Order by 起始天数")
                     Dim tcount As Integer
                     For tcount = 0 To stockdt.Rows.Count - 1
                         ' ratevTk is a string. The sums below rely on late-bound conversion to a

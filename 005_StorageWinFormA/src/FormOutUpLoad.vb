@@ -115,7 +115,7 @@ Public Class FormOutUpLoad : Inherits FormCss
             ' Single quotes are doubled so a goods code cannot end the SQL string literal.
             strgoods = strgoods & "','" & Replace(dt.Rows(iRowNum)(0).ToString(), "'", "''")
         Next
-        strwhere = "and " & "货物编号" & " in " & strgoods & " '"
+        strwhere = "and " & "货物编号" & " in " & strgoods & "'"
         OutAttemper.searchgoods(strwhere)
         Me.Close()
         Me.Dispose()
