@@ -278,7 +278,7 @@ Public Class FormAccountInfo
             If Me.DataGrid2.CurrentRowIndex = -1 Then Exit Sub
             If PublicClass.DeleteYesNo() Then
                 myStorageAxe.Update(Me.DataGrid2, "update [fee] set [isdel]=1 where id in ", 0)
-                _infoDT = da.FeeInfoview("id,帐单编号,委托号,费用类型,应收,应付,备注", "委托号 ='" & Replace(_billno, "'", "''") & "'", "")
+                _infoDT = da.FeeInfoview("id,帐单编号,委托号,费用类型,应收,应付,备注", " and 委托号 ='" & Replace(_billno, "'", "''") & "'", "")
                 Me.DataGrid2.DataSource = _infoDT
                 Dim dg As New FormDG(DataGrid2)
                 dg.getFormatDataGrid()

@@ -142,7 +142,7 @@ Public Class FormBatchLoad
                     url = url & Order_Code & "/"
                 Else
                     Goods_Code = datable1.Rows(0).Item(0)
-                    O_GoodsDB.save(Me.ID, Goods_Code, Order_Code, state, Producing_Area, GoodsNumber, GoodsName, Serial, Order_Num, Size_Height, Input_num, Unit, Store_Num, Weight, Style, Material, Color, Volume, Size_Length, Size_Width, S_Type, Goods_Type, Creator, CreateDate)
+                    O_GoodsDB.save(Me.ID, Goods_Code, Order_Code, state, Producing_Area, GoodsNumber, GoodsName, Serial, Size_Height, Order_Num, Input_num, Unit, Store_Num, Weight, Style, Material, Color, Volume, Size_Length, Size_Width, S_Type, Goods_Type, Creator, CreateDate)
                 End If
             Next
             MsgBox("导入成功")

@@ -25,7 +25,7 @@ Public Class FormFee
             ' Now becomes a string in the current culture's date format.
             DataTime = Now
 
-            FeeBF.save(ID, AccountNo, billno, FeeType, FeeObject, DirectoryName, money, m_memo, DeclareNo, DataTime)
+            If Not FeeBF.save(ID, AccountNo, billno, FeeType, FeeObject, DirectoryName, money, m_memo, DeclareNo, DataTime) Then Exit Sub
 
             MsgBox("保存成功")
             Close()

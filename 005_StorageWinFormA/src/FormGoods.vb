@@ -55,8 +55,9 @@ Public Class FormGoods
 
             Dim ShelfLife As String = T_ShelfLife.Text
             Dim ProducePlace As String = T_ProducePlace.Text
-            ' CStr and the Now conversion below use the current culture's date format.
-            Dim ProduceDate As String = CStr(t_ProduceDate.DateTime)
+            ' CStr and the Now conversion below use the current culture's date format. No date
+            ' picked is sent as "", which the save checks where the goods type needs a date.
+            Dim ProduceDate As String = IIf(t_ProduceDate.Text = "", "", CStr(t_ProduceDate.DateTime))
 
             Dim Length As String = T_Length.Text
             Dim Width As String = T_Width.Text
@@ -65,8 +66,9 @@ Public Class FormGoods
             Dim SubCategory As String = Replace(RightStr(B_GoodsType.Text), "'", "‘")
             Dim Input As String = PublicInfo.realname
             Dim InputTime As String = Now
-            ' Only a return of 1 closes the form; any other result keeps the input on screen.
-            If bf.save(ID, BillNo, OrderNo, GoodsState, GoodsColor, GoodsNo, GoodsName, Packaging, GoodsType, GoodsMode, GoodsAmount, GoodsUnits, GoodsWeight, GoodsVol, ShelfLife, ProducePlace, ProduceDate, Length, Width, Height, Category, SubCategory, Input, InputTime) = 1 Then
+            ' save returns 1 when a check fails, which keeps the input on screen; a saved line
+            ' closes the form.
+            If bf.save(ID, BillNo, OrderNo, GoodsState, GoodsColor, GoodsNo, GoodsName, Packaging, GoodsType, GoodsMode, GoodsAmount, GoodsUnits, GoodsWeight, GoodsVol, ShelfLife, ProducePlace, ProduceDate, Length, Width, Height, Category, SubCategory, Input, InputTime) <> 1 Then
                 Me.Close()
                 Me.Dispose()
             Else
@@ -106,7 +108,7 @@ Public Class FormGoods
                     T_Weight.Text = .Item("重量")
                     T_Vol.Text = .Item("体积")
                     T_ShelfLife.Text = .Item("保质期")
-                    t_ProduceDate.DateTime = .Item("生产日期")
+                    t_ProduceDate.EditValue = .Item("生产日期")
                     T_ProducePlace.Text = .Item("产地")
                     T_Length.Text = .Item("长")
                     T_Width.Text = .Item("宽")

@@ -10,8 +10,14 @@ Public Class myDataGrid
     End Sub
 
     ' A grid given a new list shows it with no row selected (Mono's keeps the old row numbers).
-    Protected Overrides Sub OnDataSourceChanged(ByVal e As EventArgs)
-        ResetSelection()
-        MyBase.OnDataSourceChanged(e)
-    End Sub
+    ' The selection is dropped before the list changes, while its row numbers still exist.
+    Public Shadows Property DataSource() As Object
+        Get
+            Return MyBase.DataSource
+        End Get
+        Set(ByVal value As Object)
+            ResetSelection()
+            MyBase.DataSource = value
+        End Set
+    End Property
 End Class
