@@ -240,6 +240,15 @@ Public Class AnalysisTests
             f.B_Clear.PerformClick()
             f.B_Search.PerformClick()
             Dim shown As DataTable = f.DataGrid1.DataSource
+            ' FormWarningDG through the grid: its widths, and each row's text colour by 差异件数.
+            Assert.Equal({0, 55, 130}, {0, 1, 5}.Select(Function(c) f.DataGrid1.TableStyles(0).GridColumnStyles(c).Width))
+            Dim dg As New StorageBusniessFacadeA.FormWarningDG(f.DataGrid1)
+            Dim colour As New Dictionary(Of String, String) From {{"-2", "Red"}, {"5", "Olive"}, {"0", "Black"}}
+            For i As Integer = 0 To shown.Rows.Count - 1
+                Dim cell As New MyControl.DataGridFormatCellEventArgs(i, Brushes.Black)
+                dg.FormatGridCells(Nothing, cell)
+                Assert.Equal(colour(CStr(shown.Rows(i)("差异件数"))), CType(cell.ForeBrush, SolidBrush).Color.Name)
+            Next
             Dim chosen As String = String.Join(",", {shown.Rows(0)("id"), shown.Rows(1)("id")}.OrderBy(Function(id) CLng(id)))
             Dim deleted = Function() String.Join(",", TestDb.Query("select Id from Warning where Isdel=1 order by Id").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
             For Each answer As DialogResult In {DialogResult.No, DialogResult.Yes}
