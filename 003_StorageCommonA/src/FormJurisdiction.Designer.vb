@@ -173,7 +173,7 @@ Partial Class FormJurisdiction
         Me.CheckBox28.Name = "CheckBox28"
         Me.CheckBox28.Size = New System.Drawing.Size(80, 24)
         Me.CheckBox28.TabIndex = 50
-        Me.CheckBox28.Text = "取消对帐"
+        Me.CheckBox28.Text = "取消审核"
         '
         'CheckBox29
         '
@@ -181,7 +181,7 @@ Partial Class FormJurisdiction
         Me.CheckBox29.Name = "CheckBox29"
         Me.CheckBox29.Size = New System.Drawing.Size(80, 24)
         Me.CheckBox29.TabIndex = 49
-        Me.CheckBox29.Text = "取消审核"
+        Me.CheckBox29.Text = "取消对帐"
         '
         'CheckBox27
         '

@@ -3,13 +3,11 @@ Public Class GoodsTypeBF
 
     Sub save(ByVal id As String, ByVal TypeNo As String, ByVal typename1 As String, ByVal typename2 As String, ByVal IsProduceDate As String, ByVal LimitsNum As String, ByVal state As String)
         Dim GoodsTypeDB As New GoodsTypeDB
-        ' If either name is empty, the user is warned once and nothing is saved.
+        ' If either name is empty, nothing is saved: the error goes to the caller, which shows it.
         If typename1 = "" Then
-            MsgBox("货物大类不能为空")
-            Exit Sub
+            Throw New Exception("货物大类不能为空")
         ElseIf typename2 = "" Then
-            MsgBox("货物小类不能为空")
-            Exit Sub
+            Throw New Exception("货物小类不能为空")
         End If
         If LimitsNum = "" Then
             ' The integer 0 becomes the string "0" here, because LimitsNum is a String.

@@ -324,10 +324,11 @@ Public Class FormMain
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
-        ' The form is disposed before Sub_Main.main runs. That call starts from inside this click
-        ' handler, which has not yet returned.
+        ' Sub_Main.main starts from inside this click handler, which has not yet returned. The form
+        ' is only closed: disposing it here makes Mono end the new login's modal loop at once. The
+        ' flag is cleared so that cancelling that login ends the program.
         Me.Close()
-        Me.Dispose()
+        Sub_Main.Login = False
         Call Sub_Main.main()
     End Sub
 
