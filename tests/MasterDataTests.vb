@@ -225,7 +225,10 @@ Public Class MasterDataTests
                 Boxes.Answer = DialogResult.No : d.B_Save.PerformClick()
             End Sub),
             Use(Of FormAddDay)(Sub(d)
-                seen.Add(d.T_Rate.Text) : d.T_Rate.Text = "0.6" : d.B_Save.PerformClick()
+                ' An edited band, continued: the next band is added after it.
+                seen.Add(d.T_Rate.Text) : d.T_End.Text = "20" : d.T_Rate.Text = "0.6"
+                Boxes.Answer = DialogResult.Yes : d.B_Save.PerformClick()
+                d.T_Rate.Text = "0.4" : Boxes.Answer = DialogResult.No : d.B_Save.PerformClick()
             End Sub),
             Use(Of FormRateDay)(Sub(r)
                 seen.Add(r.T_RateDayNo.Text) : r.B_Add.PerformClick() : r.B_Exit.PerformClick()
@@ -233,9 +236,9 @@ Public Class MasterDataTests
             Use(Of FormAddDay)(Sub(d)
                 d.T_First.Text = "1" : d.T_Rate.Text = "2" : d.B_Save.PerformClick()
             End Sub))
-        Assert.Equal(New Object() {"R1", "10", 2, "0.8", "R2", 3}, seen.ToArray())
-        Assert.Equal({"是否继续使用该窗口？", "请检查输入", "是否继续使用该窗口？", "是否继续使用该窗口？", "是否继续使用该窗口？"}, texts)
-        Assert.Equal({"R1 0 10 1.2", "R1 10 10000 0.6", "R2 1 10000 2"}, Lines("select RateDayNo, DayFirst, DayEnd, Rate from RateDay"))
+        Assert.Equal(New Object() {"R1", "10", 2, "0.8", "R2", 4}, seen.ToArray())
+        Assert.Equal({"是否继续使用该窗口？", "请检查输入", "是否继续使用该窗口？", "是否继续使用该窗口？", "是否继续使用该窗口？", "是否继续使用该窗口？"}, texts)
+        Assert.Equal({"R1 0 10 1.2", "R1 10 20 0.6", "R1 20 10000 0.4", "R2 1 10000 2"}, Lines("select RateDayNo, DayFirst, DayEnd, Rate from RateDay order by id"))
     End Sub
 
     <Fact>

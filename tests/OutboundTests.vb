@@ -157,12 +157,6 @@ Public Class OutboundTests
     Public Sub SplitSharesWeightAndVolumeAndKeepsThePickList()
         Dim shares As String = ""
         Using f As FormOutAttemper = Shown(Of FormOutAttemper)(), boxes As New Dialogs
-            f.T_OrderNo.Text = "O1"
-            f.B_Search1.PerformClick()
-            f.DataGrid1.CurrentRowIndex = 0
-            Mouse("OnMouseUp", f.DataGrid1)
-            f.DataGrid2.Select(1)
-            f.B_SelectIn.PerformClick()
             boxes.OnForm = Sub(x)
                 Dim s As FormSpidGoods = x
                 Later(s, Sub()
@@ -171,14 +165,31 @@ Public Class OutboundTests
                     s.B_save.PerformClick()
                 End Sub)
             End Sub
+            ' First a split before any pick list is made: G003 of order O2.
+            f.T_OrderNo.Text = "O2"
+            f.B_Search1.PerformClick()
+            f.DataGrid1.CurrentRowIndex = 0
+            Mouse("OnMouseUp", f.DataGrid1)
+            f.DataGrid2.CurrentRowIndex = 0
+            f.SimpleButton1.PerformClick()
+            Assert.Equal({"拆分成功,请刷新！"}, boxes.Texts)
+            boxes.Texts.Clear()
+            f.T_OrderNo.Text = "O1"
+            f.B_Search1.PerformClick()
+            f.DataGrid1.CurrentRowIndex = 0
+            Mouse("OnMouseUp", f.DataGrid1)
+            f.DataGrid2.Select(1)
+            f.B_SelectIn.PerformClick()
             f.DataGrid2.CurrentRowIndex = 0
             f.SimpleButton1.PerformClick()
             Assert.Equal({"拆分成功,请刷新！"}, boxes.Texts)
             Assert.Equal("G002", Col(f.DataGrid3, "货物编号"))
         End Using
         Assert.Equal("10 6", shares)
-        Assert.Equal({"1 B1 10 200 2.5 1", "5 Y30000001 4 80 1 0", "6 Y30000002 6 120 1.5 0"},
+        Assert.Equal({"1 B1 10 200 2.5 1", "7 Y30000003 4 80 1 0", "8 Y30000004 6 120 1.5 0"},
                      Rows("select Id, BillNo, Amount, Weight, vol, Isdel from Goods where GoodsNo='G001' order by Id"))
+        Assert.Equal({"3 B3 5 50 1 1", "5 Y30000001 4 40 0.8 0", "6 Y30000002 1 10 0.2 0"},
+                     Rows("select Id, BillNo, Amount, Weight, vol, Isdel from Goods where GoodsNo='G003' order by Id"))
     End Sub
 
     <Fact>

@@ -45,7 +45,8 @@ Public Class FormAddDay
             Me.Dispose()
         End If
         ' The next band starts on this band's end day, so bands entered in a row chain without
-        ' gaps.
+        ' gaps; it is a new band, even after an edit.
+        t_id.Text = ""
         T_First.Text = [end]
         T_End.Text = ""
         T_Rate.Text = ""

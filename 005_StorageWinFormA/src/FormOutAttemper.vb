@@ -478,14 +478,14 @@ Public Class FormOutAttemper
             End If
             Dim FormSpidGoods As New FormSpidGoods
             FormSpidGoods.T_id.Text = Me.DataGrid2.Item(Me.DataGrid2.CurrentRowIndex, 0).ToString
-            ' Passes the current row's id and its 件数, 重量 and 体积 (columns 0, 4, 5, 6). The picking
-            ' list is re-read after the dialog closes.
+            ' Passes the current row's id and its 件数, 重量 and 体积 (columns 0, 4, 5, 6). A picking
+            ' list, where there is one, is re-read after the dialog closes.
             FormSpidGoods.initData.Text = CDbl(Me.DataGrid2.Item(Me.DataGrid2.CurrentRowIndex, 4).ToString) * 1
             FormSpidGoods.initWeight = CDbl(Me.DataGrid2.Item(Me.DataGrid2.CurrentRowIndex, 5).ToString) * 1
             FormSpidGoods.initVol = CDbl(Me.DataGrid2.Item(Me.DataGrid2.CurrentRowIndex, 6).ToString) * 1
             FormSpidGoods.formOutSp = Me
             FormSpidGoods.ShowDialog()
-            reshow()
+            If Not Me.DataGrid3.DataSource Is Nothing Then reshow()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

@@ -129,7 +129,8 @@ Public Class FormDepotAdm
         Dim mode As Integer = dragMode
         dragMode = 0
         If Not fxy Is Nothing Then
-            fxy.Close()
+            fxy.Hide()
+            fxy.Dispose()
             fxy = Nothing
         End If
         If Not moved Then Exit Sub
