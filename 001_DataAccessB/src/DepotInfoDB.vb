@@ -79,30 +79,34 @@ Public Class DepotInfoDB
     Public Function SavePosition(ByVal id As String, ByVal x As String, ByVal y As String) As Boolean
         Dim str As String
         str = "update DepotInfo set X =" & Num(x) & ",Y =" & Num(y) & " where id=" & Num(id) & ""
-        dbop.Update(str)
+        Dim ok As Boolean = dbop.Update(str)
         dbop.close()
         dbop.Dispose()
+        Return ok
     End Function
     Public Function SaveSize(ByVal id As String, ByVal x As String, ByVal y As String) As Boolean
         Dim str As String
         str = "update DepotInfo set width =" & Num(x) & ",length =" & Num(y) & " where id=" & Num(id) & ""
-        dbop.Update(str)
+        Dim ok As Boolean = dbop.Update(str)
         dbop.close()
         dbop.Dispose()
+        Return ok
     End Function
     Public Function SaveAreaPosition(ByVal id As String, ByVal x As String, ByVal y As String) As Boolean
         Dim str As String
         str = "update areaInfo set X =" & Num(x) & ",Y =" & Num(y) & " where id=" & Num(id) & ""
-        dbop.Update(str)
+        Dim ok As Boolean = dbop.Update(str)
         dbop.close()
         dbop.Dispose()
+        Return ok
     End Function
     Public Function SaveAreaSize(ByVal id As String, ByVal x As String, ByVal y As String) As Boolean
         Dim str As String
         str = "update areaInfo set width =" & Num(x) & ",length =" & Num(y) & " where id=" & Num(id) & ""
-        dbop.Update(str)
+        Dim ok As Boolean = dbop.Update(str)
         dbop.close()
         dbop.Dispose()
+        Return ok
     End Function
     Public Function SaveSalver(ByVal id As String, ByVal Code As String, ByVal Name As String, ByVal DepotNo As String, ByVal MaxLoadage As String, ByVal MaxVol As String) As String
         Dim str As String
