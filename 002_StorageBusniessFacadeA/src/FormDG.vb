@@ -365,13 +365,12 @@ Public Class FormCheckPlanDG
                     ' The colour comes from column 6, not from the status column in column 1 that
                     ' the other lists use.
                     tmp = Trim(grid.Item(e.Row, 6))
-                    ' This compares text, not numbers. A value starting with "-" sorts before "0"
-                    ' and turns red. Any other longer text starting with "0", or text starting
-                    ' with a higher digit, turns olive. Exactly "0" keeps the default colour. An
-                    ' empty cell also sorts before "0", so it turns red too.
-                    If tmp < "0" Then
+                    ' The text is read as a number. A negative value turns red and a positive
+                    ' value turns olive. Zero in any written form, or an empty cell, keeps the
+                    ' default colour.
+                    If Val(tmp) < 0 Then
                         e.ForeBrush = Brushes.Red
-                    ElseIf tmp > "0" Then
+                    ElseIf Val(tmp) > 0 Then
                         e.ForeBrush = Brushes.Olive
                     End If
                 End If
