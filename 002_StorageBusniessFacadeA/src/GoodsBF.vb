@@ -60,6 +60,7 @@ Public Class GoodsBF
     ''' <summary>
     ''' Replaces goods record id with two copies under new order numbers. Copy 1 gets spdata1,
     ''' spWeight1 and spVol1, and copy 2 gets the second set. The original is deleted afterwards.
+    ''' Returns 1 when the split fails.
     ''' </summary>
     Public Function spidGoods(ByVal id As String, ByVal spdata1 As String, ByVal spdata2 As String, ByVal spWeight1 As String, _
                               ByVal spWeight2 As String, ByVal spVol1 As String, ByVal spVol2 As String) As Object
@@ -116,6 +117,7 @@ Public Class GoodsBF
             dt.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
+            Return 1
         End Try
     End Function
 End Class

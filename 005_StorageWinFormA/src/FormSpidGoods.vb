@@ -20,7 +20,7 @@ Public Class FormSpidGoods
         Try
             Dim gf As StorageBusniessFacadeA.GoodsBF = New StorageBusniessFacadeA.GoodsBF()
             ' T_id is hidden, so the caller must set it, initVol and initWeight before saving.
-            gf.spidGoods(Me.T_id.Text, spData1.Text, spData2.Text, CStr(spWeight1), CStr(spWeight2), CStr(spVol1), CStr(spVol2))
+            If gf.spidGoods(Me.T_id.Text, spData1.Text, spData2.Text, CStr(spWeight1), CStr(spWeight2), CStr(spVol1), CStr(spVol2)) = 1 Then Exit Sub
             gf = Nothing
             MsgBox("拆分成功,请刷新！")
             Me.Close()
