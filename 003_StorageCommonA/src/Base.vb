@@ -138,6 +138,7 @@ Public Class Base
             If myForm.ShowDialog = DialogResult.Yes Then
                 B_Refurbish.PerformClick()
             End If
+            myForm.Dispose()
 
             ' The shared PublicInfo lookup tables are reloaded whatever the dialog returned,
             ' so other forms reading them see the change.
@@ -204,6 +205,7 @@ Public Class Base
             If myForm.ShowDialog = DialogResult.Yes Then
                 B_Refurbish.PerformClick()
             End If
+            myForm.Dispose()
 
             Dim myUser As New UserDB
             Dim myCustomer As New CustomerDB
