@@ -40,11 +40,16 @@ Public Class FormAddCustomer
         state = Me.t_state.Text
         person = Me.t_Person.Text '联系人
         address = Me.T_address.Text
-        ' This handler has no Try, so an empty or non-numeric rate makes CDbl throw before
-        ' anything is saved.
-        RateW = CDbl(Me.T_RateW.Text)
-        RateV = CDbl(Me.T_RateV.Text)
-        RateT = CDbl(Me.T_RateT.Text)
+        ' An empty or non-numeric rate makes CDbl throw; the message is shown and nothing is
+        ' saved.
+        Try
+            RateW = CDbl(Me.T_RateW.Text)
+            RateV = CDbl(Me.T_RateV.Text)
+            RateT = CDbl(Me.T_RateT.Text)
+        Catch ex As Exception
+            MsgBox(Err.Description)
+            Exit Sub
+        End Try
         ' B_RateDay is read-only, so this text comes only from loading or the picker.
         RateDay = Me.B_RateDay.Text
         tel = Me.T_tel.Text
