@@ -43,6 +43,7 @@ Public Class FormAddDay
         If MsgBox("是否继续使用该窗口？", MsgBoxStyle.YesNo, "对话框") = MsgBoxResult.No Then
             Me.Close()
             Me.Dispose()
+            Exit Sub
         End If
         ' The next band starts on this band's end day, so bands entered in a row chain without
         ' gaps; it is a new band, even after an edit.
