@@ -24,9 +24,9 @@ Public Class FormFeeType
                 ' CLng keeps the filter numeric; a bad ID or a missing row lands in the catch.
                 dt = typeDb.Infoview("*", "and id =" & CLng(yname), "")
                 With dt.Rows(0)
-                    Me.T_FeeType.Text = .Item("FeeType")
-                    Me.t_state.Text = .Item("state")
-                    Me.m_memo.Text = .Item("memo")
+                    Me.T_FeeType.Text = .Item("FeeType").ToString()
+                    Me.t_state.Text = .Item("state").ToString()
+                    Me.m_memo.Text = .Item("memo").ToString()
                 End With
             End If
             If Me.t_id.Text.Length = 0 Then
