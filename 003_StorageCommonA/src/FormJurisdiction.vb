@@ -124,6 +124,7 @@ Public Class FormJurisdiction
             dt.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
+            Me.Close()
         End Try
     End Sub
 
