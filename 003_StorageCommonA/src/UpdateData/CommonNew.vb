@@ -13,6 +13,7 @@ Namespace UpdateData
         Public sql11 As String
         Public sql22 As String
         Public sql33 As String
+        Protected hasError As Boolean
         '判断列值是否重复
         Function StrEqual(ByVal DG As DataGrid, ByVal i As Integer, ByVal str As String) As Boolean
             Dim dt As DataTable
@@ -39,8 +40,9 @@ Namespace UpdateData
         '批量更新
         Overridable Function Update(ByVal DG As DataGrid, ByVal sql1 As String, ByVal i As Integer) As Boolean
             sql11 = sql1
+            hasError = False
             OpUpdate(DG, 0, i)
-            Return True
+            Return Not hasError
         End Function
         '批量更新操作
         Friend Sub OpUpdate(ByVal DG As DataGrid, ByVal j As Integer, ByVal i As Integer)
@@ -75,6 +77,7 @@ Namespace UpdateData
                     OpUpdate(DG, nextRow + 1, i)
                 End If
             Catch eg As Exception
+                hasError = True
                 MsgBox(Err.Description)
             End Try
         End Sub
@@ -86,6 +89,7 @@ Namespace UpdateData
                     .Update(sql11 & sqlBac + ")")
                 End With
             Catch eg As Exception
+                hasError = True
                 MsgBox(Err.Description)
             End Try
         End Sub
@@ -108,6 +112,7 @@ Namespace UpdateData
                     .Update(sql22 & sqlBac + "))")
                 End With
             Catch eg As Exception
+                hasError = True
                 MsgBox(Err.Description)
             End Try
         End Sub
@@ -132,6 +137,7 @@ Namespace UpdateData
                     .Update(sql33 & sqlBac + "))")
                 End With
             Catch eg As Exception
+                hasError = True
                 MsgBox(Err.Description)
             End Try
         End Sub
