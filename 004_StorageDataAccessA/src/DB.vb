@@ -31,6 +31,7 @@ Public Class GoodsTypeDB
             dbopa.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
         End Try
 
 
@@ -51,6 +52,7 @@ Public Class GoodsTypeDB
             dbopa.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
         End Try
     End Function
     '搜索
@@ -68,6 +70,7 @@ Public Class GoodsTypeDB
             dbopa.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
         End Try
 
 
@@ -122,6 +125,7 @@ Public Class GoodsDB
             dbopa.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
+            Throw
         End Try
     End Function
     '============================================================================
@@ -199,6 +203,7 @@ Public Class GoodsDB
             dbopa.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
         End Try
 
 
@@ -433,6 +438,7 @@ Public Class CustomerDB
             dbopa.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
         End Try
 
 
