@@ -23,15 +23,21 @@ Public Class LoginInfoDB
         Dim vDBOP As New DBOP.DBOPA
 
         vDBOP.Update("update [LoginInfo] set [number]='" & SqlText(num) & "'+1 where isdel=0")
+        vDBOP.close()
+        vDBOP.Dispose()
     End Sub
     Sub Update(ByVal sql As String)
+        Dim vDBOP As DBOP.DBOPA = Nothing
         Try
-            Dim vDBOP As New DBOP.DBOPA
+            vDBOP = New DBOP.DBOPA
             vDBOP.Update(sql)
-            vDBOP.close()
-            vDBOP.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+        Finally
+            If vDBOP IsNot Nothing Then
+                vDBOP.close()
+                vDBOP.Dispose()
+            End If
         End Try
     End Sub
 End Class
