@@ -16,8 +16,9 @@ Public Class OrderDB
              ByVal InputDate As String, ByVal GoodsValue As String, ByVal Amount As String, ByVal Vol As String, ByVal weight As String, ByVal RArriveDate As String, _
              ByVal InvalidationDate As String, ByVal FeeWay As String, ByVal Memo As String, ByVal SalePerson As String, ByVal Person As String)
 
+        Dim vDBOP As DBOP.DBOPA = Nothing
         Try
-            Dim vDBOP As New DBOP.DBOPA
+            vDBOP = New DBOP.DBOPA
 
             Dim usid As String
             If id.Length = 0 Then
@@ -28,10 +29,14 @@ Public Class OrderDB
                 & "',[weight]='" & SqlText(weight) & "',[RArriveDate]='" & SqlText(RArriveDate) & "',[InvalidationDate]='" & SqlText(InvalidationDate) & "',[FeeWay]='" & SqlText(FeeWay) & "',[Memo]='" & SqlText(Memo) & "',[SalePerson]='" & SqlText(SalePerson) & "',[AmendPerson]='" & SqlText(Person) & "' where  Id =" & SqlNumber(id) & ""
             End If
             vDBOP.Update(usid)
-            vDBOP.close()
-            vDBOP.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
+        Finally
+            If vDBOP IsNot Nothing Then
+                vDBOP.close()
+                vDBOP.Dispose()
+            End If
         End Try
     End Sub
     Function Infoview(ByVal viewstr As String, ByVal selectstr As String, ByVal orderstr As String) As DataTable
@@ -59,9 +64,12 @@ Public Class OrderDB
     Function GoodsInfoview(ByVal viewstr As String, ByVal selectstr As String, ByVal orderstr As String) As DataTable
         Dim vCmdStr As String = "select " & viewstr & " from ViewGoods where Isdel=0  " & selectstr & "" & orderstr
         Dim vDBOP As New DBOP.DBOPA
-        GoodsInfoview = vDBOP.search(vCmdStr).Tables(0)
-        vDBOP.close()
-        vDBOP.Dispose()
+        Try
+            GoodsInfoview = vDBOP.search(vCmdStr).Tables(0)
+        Finally
+            vDBOP.close()
+            vDBOP.Dispose()
+        End Try
     End Function
     Function FeeInfoview(ByVal viewstr As String, ByVal selectstr As String, ByVal orderstr As String) As DataTable
         Try
@@ -89,6 +97,7 @@ Public Class OrderDB
             vDBOP.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
         End Try
     End Function
     Sub updateState(ByVal Tag As String, ByVal OrderNo As String)
