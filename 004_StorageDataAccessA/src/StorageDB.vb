@@ -22,14 +22,18 @@ Public Class StorageDB
         End Try
     End Sub
     Function Infoview(ByVal viewstr As String, ByVal selectstr As String, ByVal orderstr As String) As DataTable
+        Dim vDBOP As DBOP.DBOPA = Nothing
         Try
             Dim vCmdStr As String = "select " & viewstr & " from [ViewSalverInfo] where Isdel=0 " & selectstr & "" & orderstr
-            Dim vDBOP As New DBOP.DBOPA
+            vDBOP = New DBOP.DBOPA
             Infoview = vDBOP.search(vCmdStr).Tables(0)
-            vDBOP.close()
-            vDBOP.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+        Finally
+            If vDBOP IsNot Nothing Then
+                vDBOP.close()
+                vDBOP.Dispose()
+            End If
         End Try
     End Function
     Function DepotInfoview(ByVal viewstr As String, ByVal selectstr As String, ByVal orderstr As String) As DataTable
