@@ -15,18 +15,20 @@ Public Class UserDB
     Sub save(ByVal id As String, ByVal code As String, ByVal name As String, ByVal CompanyCode As String, ByVal CompanyName As String, _
          ByVal state As String, ByVal memo As String)
         Dim vDBOP As New DBOP.DBOPA
-
-        Dim usid As String
-        If id.Length = 0 Then
-            usid = "insert into  [UserInfo] ([Code], [Name], [CompanyCode], [CompanyName], [State], [Memo]) values ( '" & _
-                    SqlText(code) & "','" & SqlText(name) & "','" & SqlText(CompanyCode) & "','" & SqlText(CompanyName) & "','" & SqlText(state) & "','" & SqlText(memo) & "')"
-        Else
-            usid = "update  [UserInfo] set [Code]='" & SqlText(code) & "', [Name] ='" & SqlText(name) & "',[CompanyCode]='" & SqlText(CompanyCode) & "',[CompanyName]='" & SqlText(CompanyName) & "',[State]='" & SqlText(state) & "',[Memo]='" & SqlText(memo) & "' where  [Id] =" & _
-            SqlNumber(id) & ""
-        End If
-        vDBOP.Update(usid)
-        vDBOP.close()
-        vDBOP.Dispose()
+        Try
+            Dim usid As String
+            If id.Length = 0 Then
+                usid = "insert into  [UserInfo] ([Code], [Name], [CompanyCode], [CompanyName], [State], [Memo]) values ( '" & _
+                        SqlText(code) & "','" & SqlText(name) & "','" & SqlText(CompanyCode) & "','" & SqlText(CompanyName) & "','" & SqlText(state) & "','" & SqlText(memo) & "')"
+            Else
+                usid = "update  [UserInfo] set [Code]='" & SqlText(code) & "', [Name] ='" & SqlText(name) & "',[CompanyCode]='" & SqlText(CompanyCode) & "',[CompanyName]='" & SqlText(CompanyName) & "',[State]='" & SqlText(state) & "',[Memo]='" & SqlText(memo) & "' where  [Id] =" & _
+                SqlNumber(id) & ""
+            End If
+            vDBOP.Update(usid)
+        Finally
+            vDBOP.close()
+            vDBOP.Dispose()
+        End Try
     End Sub
     Sub Update(ByVal sql As String)
         Try
@@ -70,10 +72,11 @@ Public Class UserDB
         vDBOP.Dispose()
     End Sub
     Function add() As String
+        Dim vDBOP As DBOP.DBOPA = Nothing
         Try
             Dim vCmdStr As String
             vCmdStr = "update AdminCode set [Code] = [Code] +1 where CodeType ='userinfo'"
-            Dim vDBOP As New DBOP.DBOPA
+            vDBOP = New DBOP.DBOPA
             vDBOP.Update(vCmdStr)
 
             vCmdStr = "select [Code] from AdminCode where CodeType = 'userinfo'"
@@ -82,10 +85,14 @@ Public Class UserDB
             dt = vDBOP.search(vCmdStr).Tables(0)
 
             add = dt.Rows(0)(0) * 1 + 100
-            vDBOP.close()
-            vDBOP.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
+        Finally
+            If vDBOP IsNot Nothing Then
+                vDBOP.close()
+                vDBOP.Dispose()
+            End If
         End Try
     End Function
 End Class
