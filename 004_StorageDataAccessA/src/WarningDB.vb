@@ -36,6 +36,7 @@ Public Class WarningDB
             vDBOP.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Infoview = New DataTable()
         End Try
     End Function
     Sub Delete(ByVal sql As String)
