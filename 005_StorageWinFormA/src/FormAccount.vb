@@ -46,7 +46,7 @@ Public Class FormAccount
                     If Me.DataGrid1.IsSelected(i) Then
                         ' Column 2 is 订单编号 in that same column list, so reordering those columns
                         ' changes what is passed to DeleteGoods.
-                        updatemian = dt.Rows(i)(2)
+                        updatemian = Me.DataGrid1.Item(i, 2)
                         ExDB.DeleteGoods(updatemian)
                     End If
                 Next
@@ -133,9 +133,12 @@ Public Class FormAccount
                 MsgBox("请检查货物编号输入是否正确，没有找到满足该条件的订单")
                 Exit Sub
             Else
-                ' Only the first matching row's 委托号 is used, as a prefix match.
-                reInfo = dt.Rows(0)(0)  '委托号
-                aa &= " and 委托号 LIKE '" & SqlText(reInfo) & "%'"
+                ' Every matching row's 委托号 is used, in the same form as the goods-name filter.
+                reInfo = " ('0"
+                For i = 0 To dt.Rows.Count - 1
+                    reInfo &= "','" & SqlText(dt.Rows(i)(0).ToString)  '委托号
+                Next
+                aa &= " and 委托号 in " & reInfo & "')"
             End If
         End If
 
