@@ -38,6 +38,12 @@ Public Class FormBatchLoad
             xsdate = DataGrid1.DataSource
             Dim C_code, C_Name, O_code, New_code, S_Type, Saler, Sold_Date, GoodsNumber As String
             For i As Integer = 0 To xsdate.Rows.Count - 1
+                oWeight = ""
+                oLPrice = ""
+                oSPrice = ""
+                oOtPrice = ""
+                [like] = ""
+                Remark = ""
                 O_code = xsdate.Rows(i).Item(0)
                 C_Name = xsdate.Rows(i).Item(1)
                 ' An unknown customer name returns no rows, so Rows(0) throws and the catch shows
@@ -45,17 +51,20 @@ Public Class FormBatchLoad
                 C_code = C_CustomerDB.Infoview("CompanyCode", " and CompanyName='" & Replace(C_Name, "'", "''") & "'", "").Rows(0).Item(0)
                 GoodsNumber = xsdate.Rows(i).Item(2)
                 S_Type = xsdate.Rows(i).Item(3)
-                ' Empty cells skip the assignment. These variables are declared outside the loop,
-                ' so they keep the last non-empty value seen in an earlier row.
+                ' Empty cells skip the assignment. These variables are cleared at the start of each
+                ' row, so an empty cell saves an empty value.
                 If Not IsDBNull(xsdate.Rows(i).Item(4)) Then
                     oLPrice = xsdate.Rows(i).Item(4)
                 End If
                 If Not IsDBNull(xsdate.Rows(i).Item(5)) Then
                     oWeight = xsdate.Rows(i).Item(5)
                 End If
-                ' Column 6 has no DBNull check, so an empty cell here cannot convert to String and
-                ' ends the import through the catch.
-                oVolume = xsdate.Rows(i).Item(6)
+                ' Column 6 is checked for DBNull like the others, so an empty cell saves an empty
+                ' value.
+                oVolume = ""
+                If Not IsDBNull(xsdate.Rows(i).Item(6)) Then
+                    oVolume = xsdate.Rows(i).Item(6)
+                End If
                 If Not IsDBNull(xsdate.Rows(i).Item(7)) Then
                     oSPrice = xsdate.Rows(i).Item(7)
                 End If
@@ -147,9 +156,8 @@ Public Class FormBatchLoad
             Next
             MsgBox("导入成功")
             Me.DataGrid1.DataSource = Nothing
-            ' This message is shown even when every order number matched, and then it holds only
-            ' the prefix.
-            MsgBox(url)
+            ' This message is shown only when at least one order number did not match.
+            If url <> "请检查以下订单编号： " Then MsgBox(url)
         Catch err As Exception
             MsgBox("导入文件内容格式有错误")
         End Try
@@ -166,7 +174,13 @@ Public Class FormBatchLoad
             Dim book As Excel.Workbook
             Dim sheet As Excel.Worksheet
             app = New Excel.ApplicationClass
-            book = app.Workbooks.Open(strPathName)
+            Try
+                book = app.Workbooks.Open(strPathName)
+            Catch err As Exception
+                app.Quit()
+                MsgBox("选择导入文件不正确")
+                Exit Sub
+            End Try
             sheet = book.ActiveSheet
             If sheet.Cells(1, 2).value <> "货物编号" Then
                 ' Quit runs before the message box, so Excel is not left running while the message
@@ -213,6 +227,7 @@ Public Class FormBatchLoad
     ''' goods import so only order import can read this table.
     ''' </summary>
     Private Sub b_preview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_preview.Click
+        Dim app As Excel.Application = Nothing
         Try
             If Me.B_OrderPathway.Text = "" Then
                 MsgBox("路径不能为空")
@@ -222,7 +237,6 @@ Public Class FormBatchLoad
             Me.B_LoadOrder.Enabled = True
             Dim dtOrder As New DataTable()
             Dim O_GoodsDB As GoodsDB = New GoodsDB()
-            Dim app As Excel.Application
             Dim book As Excel.Workbook
             Dim sheet As Excel.Worksheet
             app = New Excel.ApplicationClass
@@ -295,6 +309,8 @@ Public Class FormBatchLoad
             app = Nothing
             dtOrder.Dispose()
         Catch err As Exception
+            If Not app Is Nothing Then app.Quit()
+            app = Nothing
             MsgBox("导入文件内容格式有错误")
         End Try
     End Sub
@@ -304,6 +320,7 @@ Public Class FormBatchLoad
     ''' reads by index.
     ''' </summary>
     Private Sub b_preview1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_preview1.Click
+        Dim app As Excel.Application = Nothing
         Try
             If Me.B_GoodsPathway.Text = "" Then
                 MsgBox("路径不能为空")
@@ -313,7 +330,6 @@ Public Class FormBatchLoad
             Me.B_LoadGoods.Enabled = True
             Dim dtGoods As New DataTable()
             Dim O_GoodsDB As GoodsDB = New GoodsDB()
-            Dim app As Excel.Application
             Dim book As Excel.Workbook
             Dim sheet As Excel.Worksheet
             app = New Excel.ApplicationClass
@@ -418,6 +434,8 @@ Public Class FormBatchLoad
             app = Nothing
             dtGoods.Dispose()
         Catch err As Exception
+            If Not app Is Nothing Then app.Quit()
+            app = Nothing
             MsgBox("导入文件内容格式有错误")
         End Try
     End Sub
