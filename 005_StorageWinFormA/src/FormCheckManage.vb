@@ -64,12 +64,13 @@ Public Class FormCheckManage
     End Sub
 
     Private Sub B_Amend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Amend.Click
-        Dim setFrm As New FormCheckPlan
         ' This check must run before CurrentRowIndex is read.
         If Me.DataGrid1.VisibleRowCount = 0 Then Exit Sub
+        Dim setFrm As New FormCheckPlan
         ' Column 0 holds id because id comes first in the field list passed to Infoview.
         setFrm.t_id.Text = Me.DataGrid1.Item(Me.DataGrid1.CurrentRowIndex, 0).ToString
         setFrm.ShowDialog()
+        setFrm.Dispose()
     End Sub
 
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
@@ -93,9 +94,10 @@ Public Class FormCheckManage
     End Sub
 
     Private Sub DataGrid1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataGrid1.DoubleClick
-        Dim setFrm As New FormCheckPlan
         If Me.DataGrid1.VisibleRowCount = 0 Then Exit Sub
+        Dim setFrm As New FormCheckPlan
         setFrm.t_id.Text = Me.DataGrid1.Item(Me.DataGrid1.CurrentRowIndex, 0).ToString
         setFrm.ShowDialog()
+        setFrm.Dispose()
     End Sub
 End Class
