@@ -30,6 +30,7 @@ Public Class FormDetail
 
     Private Sub DG_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DG.DoubleClick
         ' Columns 2 and 3 depend on the column order Infoview returns for "*".
+        If DG.VisibleRowCount = 0 Then Exit Sub
         OrderNo = DG.Item(DG.CurrentRowIndex, 2).ToString
         BillNo = DG.Item(DG.CurrentRowIndex, 3).ToString
         Me.DialogResult = DialogResult.Yes
