@@ -83,6 +83,7 @@ Public Class FormFeeManage
             If StorageCommonA.PublicClass.DeleteYesNo() Then
                 ma.Update(Me.DataGrid1, "update fee set isdel=1 where id in ", 0)
                 StorageCommonA.PublicClass.DeleteSuccess()
+                reshow()
             End If
         Catch Ex As Exception
             MsgBox(Err.Description)
@@ -100,7 +101,7 @@ Public Class FormFeeManage
             Dim sql As String
             If MsgBox("确认要对所选的帐单审核吗？", MsgBoxStyle.YesNo, "审核对话框") = MsgBoxResult.Yes Then
                 If Auditingflag = 1 Then
-                    sql = "update fee set tag='已审核',Auditingflag='1',auditingNo ='" & Replace(auditingNo, "'", "''") & " ',auditingperson='" & Replace(auditingname, "'", "''") & "',auditingdate='" & Now & "',auditingmemo='" & Replace(auditingmemo, "'", "''") & "' where id in "
+                    sql = "update fee set tag='已审核',Auditingflag='1',auditingNo ='" & Replace(auditingNo, "'", "''") & "',auditingperson='" & Replace(auditingname, "'", "''") & "',auditingdate='" & Now & "',auditingmemo='" & Replace(auditingmemo, "'", "''") & "' where id in "
                     Dim mu1 As New StorageCommonA.UpdateData.MassUpdate
                     If mu1.StrEqual(Me.DataGrid1, 2, "") Or Not mu1.StrEqual(Me.DataGrid1, 13, "0") Then
                         MsgBox("所选的帐单已审核或被退回,无法审核！")
@@ -114,6 +115,10 @@ Public Class FormFeeManage
                     sql = "update fee set tag='审核退回',AuditingFlag='2',Auditingmemo='" & Replace(auditingmemo, "'", "''") & "' where id in "
 
                     Dim mu2 As New StorageCommonA.UpdateData.MassUpdate
+                    If mu2.StrEqual(Me.DataGrid1, 18, "1") Or mu2.StrEqual(Me.DataGrid1, 22, "1") Or mu2.StrEqual(Me.DataGrid1, 26, "1") Then
+                        MsgBox("所选的帐单部分已经锁定，无法退回！")
+                        Exit Sub
+                    End If
                     mu2.Update(Me.DataGrid1, sql, 0)
                     mu2 = Nothing
                     MsgBox("审核退回")
@@ -226,7 +231,7 @@ Public Class FormFeeManage
                 End If
 
                 If signtag = 1 Then
-                    sql = "update fee set tag='已签字',signTag='" + Replace(signtag.Trim(), "'", "''") + "',signNo ='" & Replace(signno, "'", "''") & " ',signperson='" & StorageCommonA.PublicInfo.realname & "',signdate='" & Now & "' where id in "
+                    sql = "update fee set tag='已签字',signTag='" + Replace(signtag.Trim(), "'", "''") + "',signNo ='" & Replace(signno, "'", "''") & "',signperson='" & StorageCommonA.PublicInfo.realname & "',signdate='" & Now & "' where id in "
                     Dim mu1 As New StorageCommonA.UpdateData.MassUpdate
                     If mu1.StrEqual(Me.DataGrid1, 2, "") Then
                         MsgBox("所选的帐单未生成帐单编号,无法签字！")
@@ -430,7 +435,7 @@ Public Class FormFeeManage
             Dim i As Integer
             For i = 0 To dt.Rows.Count - 1
                 If Me.DataGrid1.IsSelected(i) Then
-                    dr = dt.Rows(i)
+                    dr = dt.DefaultView(i).Row
                     sqltotal = sqltotal + dr(6)
                     sqltotalA = sqltotalA + dr(7)
                     dr = Nothing
