@@ -243,6 +243,7 @@ Partial Public Class FormGoodsInStat
             Dim FormUser As StorageCommonA.Base = New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             FormUser.a = Me
             FormUser.ShowDialog()
+            FormUser.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -254,6 +255,7 @@ Partial Public Class FormGoodsInStat
             Dim FormUser As StorageCommonA.Base = New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             FormUser.a = Me
             FormUser.ShowDialog()
+            FormUser.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -265,6 +267,7 @@ Partial Public Class FormGoodsInStat
             Dim FormUser As StorageCommonA.Base = New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             FormUser.a = Me
             FormUser.ShowDialog()
+            FormUser.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -276,6 +279,7 @@ Partial Public Class FormGoodsInStat
             Dim FormUser As StorageCommonA.Base = New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             FormUser.a = Me
             FormUser.ShowDialog()
+            FormUser.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -304,6 +308,7 @@ Partial Public Class FormGoodsInStat
                 ' paired with it.
                 B_SalverNo.Text = ""
             End If
+            FormDepot.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -330,6 +335,7 @@ Partial Public Class FormGoodsInStat
             Dim FormUser As StorageCommonA.Base = New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             FormUser.a = Me
             FormUser.ShowDialog()
+            FormUser.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -345,6 +351,7 @@ Partial Public Class FormGoodsInStat
                 Me.B_SalverNo.Text = FormDepot.SalverNo
                 Me.B_Storage.Text = FormDepot.Depotcode
             End If
+            FormDepot.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
