@@ -17,9 +17,10 @@ Public Class FormIn
 #End Region
 
     Private Sub b_preview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_preview.Click
+        Dim tr As System.IO.StreamReader = Nothing
         Try
             If B_pathway.Text = "" Then MsgBox("路径不能为空") : Exit Sub
-            Dim tr As System.IO.StreamReader = New System.IO.StreamReader(B_pathway.Text)
+            tr = New System.IO.StreamReader(B_pathway.Text)
             Dim dt As New DataTable
             Dim dtcolumn, dtcolumn1, dtcolumn2 As DataColumn
             Dim colOperator As DataColumn
@@ -64,6 +65,8 @@ Public Class FormIn
             dt.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
+        Finally
+            If Not tr Is Nothing Then tr.Close()
         End Try
     End Sub
 
@@ -93,18 +96,17 @@ Public Class FormIn
             Dim dv As DataView
             dv = dt.DefaultView
 
-            ' Grid row i is matched to table row i, which holds only while the default view is
-            ' unsorted and unfiltered.
+            ' Grid row i is matched to row i of the default view, which follows the grid's
+            ' sort and filter.
             For i = 0 To dv.Count - 1
                 If DG.IsSelected(i) = True Then
-                    SelectIDS.Add(i)
+                    SelectIDS.Add(dv(i).Row)
                 End If
             Next
 
-            ' Rows are only marked deleted here, so the collected indexes stay valid until
-            ' AcceptChanges removes them all.
+            ' Rows are only marked deleted here, and AcceptChanges removes them all.
             For i = SelectIDS.Count - 1 To 0 Step -1
-                dt.Rows(SelectIDS(i)).Delete()
+                CType(SelectIDS(i), DataRow).Delete()
             Next i
             dt.AcceptChanges()
             T_total.Text = (dt.Rows.Count)
