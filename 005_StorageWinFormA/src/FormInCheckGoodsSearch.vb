@@ -95,6 +95,7 @@ Public Class FormInCheckGoodsSearch
     Private Sub B_Clear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Clear.Click
         ' T_Vol and its unit labels sit on the form itself, not inside GroupBox1.
         ClearControl(Me.GroupBox1)
+        Me.T_Vol.Text = ""
     End Sub
 
     Private Sub B_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Exit.Click
