@@ -90,6 +90,7 @@ Public Class FormInSearch
             Dim f As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTCustomerInfo, "Customer", "viewCustomer", "StorageCommonA.FormAddCustomer", "1", "2", 3, 4, "货主")
             f.a = Me
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -111,12 +112,12 @@ Public Class FormInSearch
 
             _dt = DataGrid1.DataSource
             Dim LineNo1 As Integer = 0
-            ' Grid row j is matched to table row j by position.
+            ' Grid row j is matched to row j of the default view, which follows the grid's sort.
             For j = LineNo1 To CType(DataGrid1.DataSource, DataTable).Rows.Count - 1
                 If DataGrid1.IsSelected(j) Then
                     ' Item(0) is [id] only while [id] stays first in the column list of the search
                     ' query.
-                    billno = billno & "," & _dt.Rows(j).Item(0)
+                    billno = billno & "," & _dt.DefaultView(j).Item(0)
                     m = m + 1
                 End If
             Next
@@ -127,6 +128,7 @@ Public Class FormInSearch
                 Exit Sub
             End If
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -138,6 +140,7 @@ Public Class FormInSearch
             Dim f As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
             f.a = Me
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
