@@ -15,9 +15,9 @@ Public Class FormLogin
             Dim LoginInfoDb As New StorageDataAccessA.LoginInfoDB
             Dim dt2 As New DataTable
             Dim username, password As String
-            If Trim(T_username.Text = "") = True Then
+            If Trim(T_username.Text) = "" Then
                 MsgBox("   请输入用户名")
-            ElseIf Trim(T_password.Text = "") = True Then
+            ElseIf Trim(T_password.Text) = "" Then
                 MsgBox("    请输入密码")
             Else
                 username = T_username.Text
