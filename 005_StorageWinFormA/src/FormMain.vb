@@ -141,6 +141,7 @@ Public Class FormMain
         If CType(IsFeeSum, Double) = 0 Then MenuItem38.Enabled = False
         If CType(IsUser, Double) = 0 Then MenuItem6.Enabled = False
         If CType(IsCustomer, Double) = 0 Then MenuItem8.Enabled = False
+        If CType(IsRate, Double) = 0 Then MenuItem9.Enabled = False
         If CType(IsGoodsType, Double) = 0 Then MenuItem10.Enabled = False
         If CType(IsFeeType, Double) = 0 Then MenuItem21.Enabled = False
 
