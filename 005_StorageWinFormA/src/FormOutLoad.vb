@@ -42,14 +42,13 @@ Public Class FormOutLoad
             Dim table1 As Data.DataView = table.DefaultView
             For i = 0 To table1.Count - 1
                 If DG.IsSelected(i) Then
-                    a.Add(i)
+                    a.Add(table1(i).Row)
                 End If
             Next
-            ' Deleting from the highest index down keeps the lower indexes valid. The indexes come
-            ' from the default view, so they match table rows only while that view keeps table
-            ' order.
+            ' The selected rows are collected from the default view first, so they match the
+            ' grid in any sort order.
             For i = a.Count - 1 To 0 Step -1
-                table.Rows(a(i)).Delete()
+                CType(a(i), DataRow).Delete()
             Next
             ' This drops the deleted rows, so Rows.Count gives the remaining total.
             table.AcceptChanges()
@@ -69,13 +68,14 @@ Public Class FormOutLoad
         Dim i As Integer
         Dim linestring As String
         Dim newline As DataRow
+        Dim sr As StreamReader = Nothing
         Try
             If Me.B_pathway.Text = "" Then
                 MsgBox("路径不能为空")
                 Exit Sub
             End If
             path = Me.B_pathway.Text
-            Dim sr As StreamReader = New StreamReader(path)
+            sr = New StreamReader(path)
             table = New DataTable
             codecolumn = New DataColumn
             usernamecolumn = New DataColumn
@@ -111,6 +111,8 @@ Public Class FormOutLoad
             sr.Close()
         Catch ex As Exception
             MsgBox(Err.Description)
+        Finally
+            If Not sr Is Nothing Then sr.Close()
         End Try
     End Sub
 
@@ -162,6 +164,8 @@ Public Class FormOutLoad
 
             ' A single pending match gives the bill and order directly. Several matches ask the
             ' user to choose one.
+            BillNo = ""
+            NewOrderNo = ""
             If containerdt.Rows.Count = 1 Then
                 BillNo = CStr(containerdt.Rows(0)(3))
                 NewOrderNo = CStr(containerdt.Rows(0)(4))
@@ -219,13 +223,14 @@ Public Class FormOutLoad
                 If feeWayID = "按天数" Then
                     stockdt = fd.Infoview("*", CStr(" 编号='" & ratedt.Rows(0)(3) & "'"), " Order by 起始天数")
                     Dim tcount As Integer
+                    condiv = 0
                     For tcount = 0 To stockdt.Rows.Count - 1
                         ' ratevTk is a string. The sums below rely on late-bound conversion to a
                         ' number.
                         ratevTk = CStr(0)
-                        ' Tiers are sorted by start day. A tier matches only when Stockday lies
-                        ' strictly between its start and end.
-                        If (stockdt.Rows(tcount)(2) < Stockday) And (stockdt.Rows(tcount)(3) > Stockday) Then
+                        ' Tiers are sorted by start day. A tier matches when Stockday lies after
+                        ' its start and up to and including its end.
+                        If (stockdt.Rows(tcount)(2) < Stockday) And (stockdt.Rows(tcount)(3) >= Stockday) Then
                             condiv = tcount
                             Exit For
                         End If
