@@ -37,10 +37,10 @@ Partial Public Class FormOutSearch
             End If
             Dim i As Integer = 0
             oDtSelection = CType(Me.DataGrid1.DataSource, DataTable)
-            For j As Integer = 0 To CType(Me.DataGrid1.DataSource, DataTable).Rows.Count - 1
+            For j As Integer = 0 To oDtSelection.DefaultView.Count - 1
                 If Me.DataGrid1.IsSelected(j) = True Then
                     '刷选 
-                    sqlBac = sqlBac & "," & oDtSelection.Rows(j)(0)
+                    sqlBac = sqlBac & "," & oDtSelection.DefaultView(j)(0)
                     i += 1
                 End If
             Next
