@@ -69,6 +69,7 @@ Public Class FormDepotInfo
             End If
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             MsgBox(Err.Description)
         End Try
 
