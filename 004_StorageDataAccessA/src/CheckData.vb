@@ -64,6 +64,7 @@ Public Class CheckGoodsInfoDB
             StorageDB.Dispose()
         Catch er As Exception
             MsgBox("网络连接出错")
+            Throw
         End Try
     End Sub
 

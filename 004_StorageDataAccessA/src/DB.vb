@@ -105,6 +105,7 @@ Public Class GoodsDB
             dbopa.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
         End Try
 
 
@@ -233,6 +234,7 @@ Public Class FeeTypeDB
             dbopa.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
         End Try
 
 
@@ -381,6 +383,7 @@ Public Class CustomerDB
             dbopa.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
         End Try
 
 

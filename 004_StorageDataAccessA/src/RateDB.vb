@@ -40,6 +40,7 @@ Public Class RateDB
             vDBOP.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
         End Try
     End Sub
 

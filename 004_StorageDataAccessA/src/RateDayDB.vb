@@ -28,6 +28,7 @@ Public Class RateDayDB
             vDBOP.Dispose()
         Catch ex As Exception
             MsgBox("网络连接出错")
+            Throw
         End Try
     End Sub
     Function DTRateDayInfo() As DataTable

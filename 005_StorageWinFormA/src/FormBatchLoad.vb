@@ -205,7 +205,13 @@ Public Class FormBatchLoad
             Dim book As Excel.Workbook
             Dim sheet As Excel.Worksheet
             app = New Excel.ApplicationClass
-            book = app.Workbooks.Open(strPathName)
+            Try
+                book = app.Workbooks.Open(strPathName)
+            Catch err As Exception
+                app.Quit()
+                MsgBox("选择导入文件不正确")
+                Exit Sub
+            End Try
             sheet = book.ActiveSheet
             If sheet.Cells(1, 2).value <> "客户名称" Then
                 app.Quit()

@@ -298,7 +298,7 @@ Public Class FormInAttemper
                 ' read here is the one the update just used.
                 For j = 0 To CType(Me.DataGrid3.DataSource, DataTable).Rows.Count - 1
                     If Me.DataGrid3.IsSelected(j) Then
-                        sqlBac = sqlBac & "," & Dt1.Rows(j).Item(0)
+                        sqlBac = sqlBac & "," & Dt1.DefaultView(j).Item(0)
                     End If
                 Next
 
@@ -532,16 +532,15 @@ Public Class FormInAttemper
         Dim dv As DataView
         Dim al As New ArrayList
         dv = dt.DefaultView
-        ' Indexes come from the view but are used on dt.Rows, so the view must be unsorted and
-        ' unfiltered.
+        ' The selected rows are taken from the view, so they match the grid in any sort order.
         For i = 0 To dv.Count - 1
             If Me.DataGrid1.IsSelected(i) Then
-                al.Add(i)
+                al.Add(dv(i).Row)
             End If
 
         Next
         For i = 0 To al.Count - 1
-            dt.Rows(CType(al.Item(i), System.Int32)).Delete()
+            CType(al.Item(i), DataRow).Delete()
         Next
         ' Removes the rows from the screen list only; nothing is written to the database.
         dt.AcceptChanges()
@@ -559,14 +558,13 @@ Public Class FormInAttemper
         dv = dt.DefaultView
         For i = 0 To dv.Count - 1
             If Me.DataGrid2.IsSelected(i) Then
-                al.Add(i)
+                al.Add(dv(i).Row)
             End If
 
         Next
-        ' Deleting from the highest index down keeps the lower indexes pointing at the right rows.
         ' Rows that B_Choose added are still in Added state, and Delete removes them at once.
         For i = al.Count - 1 To 0 Step -1
-            dt.Rows(CType(al.Item(i), System.Int32)).Delete()
+            CType(al.Item(i), DataRow).Delete()
         Next
         dt.AcceptChanges()
         ' The dispatched goods and their totals are cleared, since they may belong to a removed

@@ -218,12 +218,12 @@ Public Class FormInCheck
         ' Rows leave the grid's table only; the database is not touched.
         For i = 0 To selectDataTable.DefaultView.Count - 1
             If DataGrid1.IsSelected(i) Then
-                arr.Add(i)
+                arr.Add(selectDataTable.DefaultView(i).Row)
             End If
         Next
         ' From the last index down, as a row still in Added state goes at once.
         For i = arr.Count - 1 To 0 Step -1
-            selectDataTable.Rows(CType(arr(i), Integer)).Delete()
+            CType(arr(i), DataRow).Delete()
         Next
         selectDataTable.AcceptChanges()
     End Sub

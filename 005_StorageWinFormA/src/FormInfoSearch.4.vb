@@ -349,18 +349,17 @@ Partial Public Class FormInfoSearch
         Dim iCount As Integer
         Dim arr As New ArrayList
         dataV = t.DefaultView
-        ' Indices are gathered first and deleted afterwards, so the loop never walks a collection
-        ' it is shrinking.
+        ' The selected rows are gathered from the view first and deleted afterwards, so they
+        ' match the grid in any sort order.
         For iCount = 0 To dataV.Count - 1
             If Me.DataGrid1.IsSelected(iCount) Then
-                arr.Add(iCount)
+                arr.Add(dataV(iCount).Row)
             End If
         Next
         For iCount = 0 To arr.Count - 1
-            ' For rows in the Unchanged state, Delete only marks them, so the indices collected
-            ' above stay valid. AcceptChanges then removes them all at once. Nothing here writes
-            ' the removal back to the database.
-            t.Rows(CInt(arr(iCount))).Delete()
+            ' AcceptChanges then removes them all at once. Nothing here writes the removal back
+            ' to the database.
+            CType(arr(iCount), DataRow).Delete()
         Next
         t.AcceptChanges()
 

@@ -141,7 +141,7 @@ Public Class FormOutAttemper
 
             For j = 0 To CType(Me.DataGrid2.DataSource, DataTable).Rows.Count - 1
                 If Me.DataGrid2.IsSelected(j) Then
-                    sqlBac = sqlBac & "," & dtGoodsInfo.Rows(j)(0)
+                    sqlBac = sqlBac & "," & dtGoodsInfo.DefaultView(j)(0)
                 End If
             Next
             dt1 = GoodsDB.Infoview("id,货物状态,货物编号,货物名称,拣货单状态,拣货单时间,拣货单号,拣货单人,件数,重量,体积,长,宽,高,货物大类,货物小类", "and id in" & sqlBac & "", ")")
@@ -194,7 +194,7 @@ Public Class FormOutAttemper
             ' The bound comes from dt1, the table last loaded into the picking list.
             For j = 0 To dt1.Rows.Count - 1
                 If Me.DataGrid3.IsSelected(j) = False Then
-                    sql = sql & "," & dtGoodsSortInfo.Rows(j)(0)
+                    sql = sql & "," & dtGoodsSortInfo.DefaultView(j)(0)
                 End If
             Next
 

@@ -265,16 +265,15 @@ Public Class FormOutCheck
         Dim dv As DataView = selectDataTable.DefaultView
         Dim i As Integer
         Dim arr As New ArrayList
-        ' Indexes are collected first. Delete only marks loaded rows until AcceptChanges, so the
-        ' stored indexes stay valid. Rows leave the grid's table only; the database is not
-        ' touched.
+        ' The selected rows are collected from the view first, so they match the grid in any
+        ' sort order. Rows leave the grid's table only; the database is not touched.
         For i = 0 To dv.Count - 1
             If DataGrid1.IsSelected(i) Then
-                arr.Add(i)
+                arr.Add(dv(i).Row)
             End If
         Next
         For i = 0 To arr.Count - 1
-            selectDataTable.Rows(CType(arr(i), Integer)).Delete()
+            CType(arr(i), DataRow).Delete()
         Next
         selectDataTable.AcceptChanges()
         selectDataTable.Dispose()

@@ -15,12 +15,13 @@ Public Class FormOutUpLoad : Inherits FormCss
     End Sub
 
     Private Sub b_preview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_preview.Click
+        Dim sr As System.IO.StreamReader = Nothing
         Try
             If Me.B_pathway.Text = "" Then
                 MsgBox("路径不能为空")
                 Exit Sub
             End If
-            Dim sr As New System.IO.StreamReader(Me.B_pathway.Text)
+            sr = New System.IO.StreamReader(Me.B_pathway.Text)
             Dim dt As New DataTable
             Dim dc1, dc2, dc3, dc4, dc5 As New DataColumn
             Dim iRowNum As Integer
@@ -54,6 +55,8 @@ Public Class FormOutUpLoad : Inherits FormCss
             sr.Close()
         Catch ex As Exception
             MsgBox(Err.Description)
+        Finally
+            If Not sr Is Nothing Then sr.Close()
         End Try
     End Sub
 
@@ -72,11 +75,11 @@ Public Class FormOutUpLoad : Inherits FormCss
             Dim i As Integer
             For i = 0 To dv.Count - 1
                 If Me.DG.IsSelected(i) Then
-                    alIndex.Add(i)
+                    alIndex.Add(dv(i).Row)
                 End If
             Next
             For i = 0 To alIndex.Count - 1
-                dt.Rows(alIndex(i)).Delete()
+                CType(alIndex(i), DataRow).Delete()
             Next
             ' Deleted rows still count in Rows.Count until AcceptChanges removes them.
             dt.AcceptChanges()
