@@ -21,11 +21,11 @@ Public Class FormWarningDG
                 Dim total As String
                 total = Trim(grid.Item(CurrentRow, 10))
 
-                ' This comparison is text, not numeric. For example, "-3" is red, "12" and "0.5"
-                ' are olive, "0" is unchanged, and "" counts as less than "0", so it is red.
-                If (total < "0") Then
+                ' The text is read as a number: "-3" is red, "12" and "0.5" are olive, and zero
+                ' in any written form, or an empty cell, is unchanged.
+                If (Val(total) < 0) Then
                     e.ForeBrush = System.Drawing.Brushes.Red
-                ElseIf (total > "0") Then
+                ElseIf (Val(total) > 0) Then
                     e.ForeBrush = System.Drawing.Brushes.Olive
                 End If
 
