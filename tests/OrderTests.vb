@@ -217,7 +217,7 @@ Public Class OrderTests
         Order("DD001", "Y1", "华联商贸", 5000, #11/30/2025 8:00:00 AM#, #12/20/2026 9:30:00 AM#)
         Order("DD002", "Y2", "东方物流", 800, Now.AddHours(-1), #1/5/2027#)
         Order("DD003", "Y3", "华联商贸", 900, #12/31/2024 10:00:00 AM#, #11/15/2026#)
-        db.Update("insert into Goods (BillNo, OrderNo, GoodsNo, GoodsName) values ('Y2','DD002','G100','可乐'),('Y3','DD003','H200','冰箱')")
+        db.Update("insert into Goods (BillNo, OrderNo, GoodsNo, GoodsName) values ('Y2','DD002','G100','可乐'),('Y3','DD003','H200','冰箱'),('Y1','DD001','K300','灯'),('Y3','DD003','K310','灯')")
         Using boxes As New Dialogs, f As New FormAccount
             f.Show()
             Dim search = Function(fill As Action) As String
@@ -229,6 +229,7 @@ Public Class OrderTests
             Assert.Equal("2: DD001 DD003", search(Sub() f.B_Customer.Text = "华联"))
             Assert.Equal("1: DD001", search(Sub() f.T_Value.Text = "5000"))
             Assert.Equal("1: DD002", search(Sub() f.T_GoodsNo.Text = "G1"))
+            Assert.Equal("2: DD001 DD003", search(Sub() f.T_GoodsNo.Text = "K3"))
             ' 预计入库 across a year's end, 录入 across months, and to now when no end is given.
             Assert.Equal("2: DD001 DD002", search(Sub()
                 f.DateEdit1.DateTime = #12/1/2026#
@@ -254,18 +255,24 @@ Public Class OrderTests
             f.B_Delete.PerformClick()
             Assert.Equal({"是否确定删除？", "删除成功！"}, boxes.Texts.Skip(1))
             Assert.Equal("2", f.T_Count.Text)
+            ' Sorted by a column, the first row shown is DD003.
+            CType(f.DataGrid1.DataSource, DataTable).DefaultView.Sort = "订单编号 DESC"
+            f.DataGrid1.Select(0)
+            f.B_Delete.PerformClick()
         End Using
-        Assert.Equal({"DD001 0", "DD002 1", "DD003 0"}, Rows("select OrderNo, Isdel from StorageOrder"))
-        Assert.Equal({"G100 1", "H200 0"}, Rows("select GoodsNo, Isdel from Goods"))
+        Assert.Equal({"DD001 0", "DD002 1", "DD003 1"}, Rows("select OrderNo, Isdel from StorageOrder"))
+        Assert.Equal({"G100 1", "H200 1", "K300 0", "K310 1"}, Rows("select GoodsNo, Isdel from Goods"))
     End Sub
 
     <Fact>
     Public Sub OrderImportSavesTheRowsOfKnownCustomers()
         Using f As New FormBatchLoad
             f.Show()
-            Pick(f, f.B_OrderPathway, Sheet(OrderHead, "DD101,华联商贸,按体积,20,500,4.5,8000,2026-12-22 10:00:00,2027-02-01,张三,one", "DD102,东方物流,按天数,30,600,6,9000,2027-01-05,2027-03-01,李四,two"))
+            ' DD105 leaves its weight, volume, value, salesman and remark empty.
+            Pick(f, f.B_OrderPathway, Sheet(OrderHead, "DD101,华联商贸,按体积,20,500,4.5,8000,2026-12-22 10:00:00,2027-02-01,张三,one", "DD102,东方物流,按天数,30,600,6,9000,2027-01-05,2027-03-01,李四,two",
+                                             "DD105,东方物流,按天数,3,,,,2027-01-05,2027-03-01,,"))
             f.b_preview.PerformClick()
-            Assert.Equal("2", f.T_Count.Text)
+            Assert.Equal("3", f.T_Count.Text)
             Assert.Equal({"导入成功"}, Click(AddressOf f.B_LoadOrder.PerformClick))
             ' An unknown customer stops the import at its row.
             Pick(f, f.B_OrderPathway, Sheet(OrderHead, "DD103,东方物流,按重量,5,50,1,100,2027-01-10,2027-01-20,李四,ok", "DD104,无此客户,按重量,5,50,1,100,2027-01-10,2027-01-20,李四,bad"))
@@ -273,12 +280,13 @@ Public Class OrderTests
             Assert.Equal({"导入文件内容格式有错误"}, Click(AddressOf f.B_LoadOrder.PerformClick))
         End Using
         Assert.Equal({"未入库 Y30000001 C101 按体积 20 4.5 500 8000 2026-12-22 10:00:00 2027-02-01 00:00:00 张三 one", "未入库 Y30000002 C102 按天数 30 6 600 9000 2027-01-05 00:00:00 2027-03-01 00:00:00 李四 two",
-                      "未入库 Y30000003 C102 按重量 5 1 50 100 2027-01-10 00:00:00 2027-01-20 00:00:00 李四 ok"},
+                      "未入库 Y30000003 C102 按天数 3 0 0 0 2027-01-05 00:00:00 2027-03-01 00:00:00  ",
+                      "未入库 Y30000004 C102 按重量 5 1 50 100 2027-01-10 00:00:00 2027-01-20 00:00:00 李四 ok"},
                      Rows("select Tag, BillNo, CompanyCode, FeeWay, Amount, Vol, weight, GoodsValue, RArriveDate, InvalidationDate, SalePerson, Memo from StorageOrder"))
         Using boxes As New Dialogs, list As New FormAccount
             list.Show()
             list.B_ReShow.PerformClick()
-            Assert.Equal("DD101 DD102 DD103", Listed(list.DataGrid1, 2))
+            Assert.Equal("DD101 DD102 DD105 DD103", Listed(list.DataGrid1, 2))
         End Using
     End Sub
 
