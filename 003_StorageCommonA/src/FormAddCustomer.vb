@@ -103,6 +103,7 @@ Public Class FormAddCustomer
             Dim base As New Base(PublicInfo.DTRateDayInfo, "RateDay", "viewRateDay", "StorageCommonA.FormRateDay", "1", "", 3, 4, "天数计费费率")
             base.a = Me
             base.ShowDialog()
+            base.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

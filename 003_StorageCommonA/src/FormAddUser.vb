@@ -86,6 +86,7 @@ Public Class FormAddUser
             Dim frmSet As New Base(PublicInfo.DTCustomerInfo, "Customer", "viewCustomer", "StorageCommonA.FormAddCustomer", "1", "2", 3, 4, "货主")
             frmSet.a = Me
             frmSet.ShowDialog()
+            frmSet.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -95,11 +96,13 @@ Public Class FormAddUser
         Dim fm As New FormJurisdiction
         fm.ID = ID
         fm.ShowDialog()
+        fm.Dispose()
     End Sub
 
     Private Sub B_AddUserName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_AddUserName.Click
         Dim frm As New FormAddUserName
         frm.ID = ID
         frm.ShowDialog()
+        frm.Dispose()
     End Sub
 End Class

@@ -53,6 +53,7 @@ Public Class FormRateDay
         adda.T_End.Text = DataGrid1.Item(DataGrid1.CurrentRowIndex, 3).ToString
         adda.T_Rate.Text = DataGrid1.Item(DataGrid1.CurrentRowIndex, 4).ToString
         adda.ShowDialog()
+        adda.Dispose()
         ' Reloads whether or not the dialog saved, then formats the grid again for the new source.
         DataGrid1.DataSource = da.Infoview("*", " 编号='" & T_RateDayNo.Text.Replace("'", "''") & "'", "")
         Dim dg As New STMDG.RateDayDG(DataGrid1)
@@ -67,6 +68,7 @@ Public Class FormRateDay
         Dim d As New FormAddDay
         d.t_RateDayNo.Text = T_RateDayNo.Text
         d.ShowDialog()
+        d.Dispose()
         DataGrid1.DataSource = da.Infoview("*", " 编号='" & T_RateDayNo.Text.Replace("'", "''") & "'", "")
         Dim dg As New STMDG.RateDayDG(DataGrid1)
         dg.getFormatDataGrid()

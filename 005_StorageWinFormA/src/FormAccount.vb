@@ -20,6 +20,7 @@ Public Class FormAccount
         Dim FormAccountInfo As New FormAccountInfo
         FormAccountInfo.ID = DataGrid1.Item(DataGrid1.CurrentRowIndex, 0).ToString
         FormAccountInfo.ShowDialog()
+        FormAccountInfo.Dispose()
     End Sub
 #End Region
 
@@ -66,6 +67,7 @@ Public Class FormAccount
 
         FormAccountInfo.ID = DataGrid1.Item(DataGrid1.CurrentRowIndex, 0).ToString
         FormAccountInfo.ShowDialog()
+        FormAccountInfo.Dispose()
         ' Unlike the double-click path, the list is reloaded once the edit dialog closes.
         reshow()
     End Sub
@@ -260,6 +262,7 @@ Public Class FormAccount
             Dim formbase As New Base(PublicInfo.DTCustomerInfo, "Customer", "viewCustomer", "StorageCommonA.FormAddCustomer", "2", "", 3, 4, "货主")
             formbase.a = Me
             formbase.ShowDialog()
+            formbase.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -273,6 +276,7 @@ Public Class FormAccount
             Dim formbase As New Base(PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
             formbase.a = Me
             formbase.ShowDialog()
+            formbase.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -302,6 +306,7 @@ Public Class FormAccount
             Dim formbase As New Base(PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
             formbase.a = Me
             formbase.ShowDialog()
+            formbase.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

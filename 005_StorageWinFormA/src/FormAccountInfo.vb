@@ -211,6 +211,7 @@ Public Class FormAccountInfo
             myGoods.OrderNo = Me.T_OrderNo.Text
             ' The goods list is reloaded after the dialog closes, so additions show at once.
             myGoods.ShowDialog()
+            myGoods.Dispose()
             goodsreshow()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -225,6 +226,7 @@ Public Class FormAccountInfo
             myGoods.OrderNo = Me.T_OrderNo.Text
             myGoods.ID = Me.DataGrid1(Me.DataGrid1.CurrentRowIndex, 0).ToString
             myGoods.ShowDialog()
+            myGoods.Dispose()
             goodsreshow()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -239,6 +241,7 @@ Public Class FormAccountInfo
             myGoods.OrderNo = Me.T_OrderNo.Text
             myGoods.ID = Me.DataGrid1(Me.DataGrid1.CurrentRowIndex, 0).ToString
             myGoods.ShowDialog()
+            myGoods.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -301,6 +304,7 @@ Public Class FormAccountInfo
         ' The fee object defaults to the owner name part of B_Customer.
         myFee.FeeObject = StrOp.RightStr(Me.B_Customer.Text)
         myFee.ShowDialog()
+        myFee.Dispose()
         feereshow()
     End Sub
 
@@ -312,6 +316,7 @@ Public Class FormAccountInfo
             ' Column 0 of the fee grid is the fee id.
             myFee.t_id.Text = Me.DataGrid2(Me.DataGrid2.CurrentRowIndex, 0).ToString
             myFee.ShowDialog()
+            myFee.Dispose()
             feereshow()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -324,6 +329,7 @@ Public Class FormAccountInfo
             myFee.billno = Me.T_billno.Text
             myFee.t_id.Text = Me.DataGrid2(Me.DataGrid2.CurrentRowIndex, 0).ToString
             myFee.ShowDialog()
+            myFee.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -338,6 +344,7 @@ Public Class FormAccountInfo
 
             myBaseForm.a = Me
             myBaseForm.ShowDialog()
+            myBaseForm.Dispose()
             Dim _CustomerName As String
             _CustomerName = Replace(StrOp.RightStr(Me.B_Customer.Text), "'", "‘")
             Dim object_customerDB As New CustomerDB
@@ -366,6 +373,7 @@ Public Class FormAccountInfo
             Dim myBaseForm As New Base(DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
             myBaseForm.a = Me
             myBaseForm.ShowDialog()
+            myBaseForm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

@@ -77,6 +77,7 @@ Public Class FormCheckManage
         Try
             Dim setFrm As New FormCheckPlan
             setFrm.ShowDialog()
+            setFrm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -88,6 +89,7 @@ Public Class FormCheckManage
             Dim setFrm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "人员")
             setFrm.a = Me
             setFrm.ShowDialog()
+            setFrm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

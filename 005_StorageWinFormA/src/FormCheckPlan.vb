@@ -161,6 +161,7 @@ Public Class FormCheckPlan
             Dim f As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTCustomerInfo, "Customer", "viewCustomer", "StorageCommonA.FormAddCustomer", "2", "", 4, 3, "货主")
             f.a = Me
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -206,6 +207,7 @@ Public Class FormCheckPlan
                 frm.T_memo.Text = Me.DataGrid1.Item(Me.DataGrid1.CurrentRowIndex, 4).ToString
             End If
             frm.ShowDialog()
+            frm.Dispose()
             ' The grid is reloaded after the dialog closes so the edited count is shown.
             reshow()
         End If
@@ -342,6 +344,7 @@ Public Class FormCheckPlan
             Dim f As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "人员")
             f.a = Me
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -381,6 +384,7 @@ Public Class FormCheckPlan
                 frm.T_memo.Text = Me.DataGrid1.Item(Me.DataGrid1.CurrentRowIndex, 4).ToString
             End If
             frm.ShowDialog()
+            frm.Dispose()
             reshow()
         End If
     End Sub

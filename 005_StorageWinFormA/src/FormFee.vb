@@ -92,6 +92,7 @@ Public Class FormFee
             Dim obj As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTFeeTypeInfo, "FeeType", "viewFeeType", "StorageCommonA.FormFeeType", "1", "", 1, 2, "费用类型")
             obj.a = Me
             obj.ShowDialog()
+            obj.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -103,6 +104,7 @@ Public Class FormFee
             Dim obj As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTCustomerInfo, "Customer", "viewCustomer", "StorageCommonA.FormAddCustomer", "2", "", 4, 3, "货主")
             obj.a = Me
             obj.ShowDialog()
+            obj.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

@@ -18,6 +18,7 @@ Public Class FormFeeManage
         Dim f As New FormFeeSearch
         f.FeeManage = Me
         f.ShowDialog()
+        f.Dispose()
     End Sub
     Public Sub search(ByVal sql As String)
         Try
@@ -64,6 +65,7 @@ Public Class FormFeeManage
     Private Sub B_AddFee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_AddFee.Click
         Dim f As New FormFee
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub B_Delete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Delete.Click
@@ -95,6 +97,7 @@ Public Class FormFeeManage
         Dim f As New FormAuditing
         f.Fee = Me
         f.ShowDialog()
+        f.Dispose()
     End Sub
     Public Sub Auditing(ByVal Auditingflag As String, ByVal auditingNo As String, ByVal auditingmemo As String, ByVal auditingname As String)
         Try
@@ -216,6 +219,7 @@ Public Class FormFeeManage
             Dim f As New FormSign
             f.Fee = Me
             f.ShowDialog()
+            f.Dispose()
             mu = Nothing
         Catch Ex As Exception
             MsgBox(Err.Description)

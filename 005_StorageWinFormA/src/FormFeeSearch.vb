@@ -155,6 +155,7 @@ Public Class FormFeeSearch
             Dim obj As New StorageCommonA.Base(PublicInfo.DTFeeTypeInfo, "FeeType", "viewFeeType", "StorageCommonA.FormFeeType", "1", "", 1, 2, "费用类型")
             obj.a = Me
             obj.ShowDialog()
+            obj.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -165,6 +166,7 @@ Public Class FormFeeSearch
             Dim obj As New StorageCommonA.Base(PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
             obj.a = Me
             obj.ShowDialog()
+            obj.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -175,6 +177,7 @@ Public Class FormFeeSearch
             Dim obj As New StorageCommonA.Base(PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
             obj.a = Me
             obj.ShowDialog()
+            obj.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -185,6 +188,7 @@ Public Class FormFeeSearch
             Dim obj As New StorageCommonA.Base(PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
             obj.a = Me
             obj.ShowDialog()
+            obj.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -195,6 +199,7 @@ Public Class FormFeeSearch
             Dim obj As New StorageCommonA.Base(PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
             obj.a = Me
             obj.ShowDialog()
+            obj.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -205,6 +210,7 @@ Public Class FormFeeSearch
             Dim obj As New StorageCommonA.Base(PublicInfo.DTCustomerInfo, "Customer", "viewCustomer", "StorageCommonA.FormAddCustomer", "2", "", 4, 3, "货主")
             obj.a = Me
             obj.ShowDialog()
+            obj.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -215,6 +221,7 @@ Public Class FormFeeSearch
             Dim obj As New StorageCommonA.Base(PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
             obj.a = Me
             obj.ShowDialog()
+            obj.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

@@ -134,6 +134,7 @@ Public Class FormGoods
             Dim pf As Base = New Base(PublicInfo.DTGoodsTypeInfo, "GoodsType", "viewGoodsType", "StorageCommonA.FormAddGoodsType", "2", "3", 4, 3, "货物分类")
             pf.a = Me
             pf.ShowDialog()
+            pf.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

@@ -292,6 +292,7 @@ Partial Public Class FormGoodsInStat
             Dim FormUser As StorageCommonA.Base = New StorageCommonA.Base(StorageCommonA.PublicInfo.DTGoodsTypeInfo, "GoodsType", "viewGoodsType", "StorageCommonA.FormAddGoodsType", "2", "3", 4, 3, "货物分类")
             FormUser.a = Me
             FormUser.ShowDialog()
+            FormUser.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -322,6 +323,7 @@ Partial Public Class FormGoodsInStat
             Dim FormUser As StorageCommonA.Base = New StorageCommonA.Base(StorageCommonA.PublicInfo.DTCustomerInfo, "Customer", "viewCustomer", "StorageCommonA.FormAddCustomer", "1", "2", 4, 3, "货主")
             FormUser.a = Me
             FormUser.ShowDialog()
+            FormUser.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

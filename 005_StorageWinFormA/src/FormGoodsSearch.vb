@@ -190,6 +190,7 @@ Public Class FormGoodsSearch
             Dim frm As New Base(PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             frm.a = Me
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -200,6 +201,7 @@ Public Class FormGoodsSearch
             Dim frm As New Base(PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             frm.a = Me
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -212,6 +214,7 @@ Public Class FormGoodsSearch
             Dim frm As New Base(PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "0", 4, 3, "用户")
             frm.a = Me
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -223,6 +226,7 @@ Public Class FormGoodsSearch
             Dim frm As New Base(PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "0", 4, 3, "用户")
             frm.a = Me
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -235,6 +239,7 @@ Public Class FormGoodsSearch
             Dim frm As New Base(PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "0", 4, 3, "用户")
             frm.a = Me
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -246,6 +251,7 @@ Public Class FormGoodsSearch
             Dim frm As New Base(PublicInfo.DTGoodsTypeInfo, "GoodsType", "viewGoodsType", "StorageCommonA.FormAddGoodsType", "2", "3", 4, 3, "货物分类")
             frm.a = Me
             frm.ShowDialog()
+            frm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

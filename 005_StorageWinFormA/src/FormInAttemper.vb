@@ -20,6 +20,7 @@ Public Class FormInAttemper
         fo.i = 1
         fo.FormAttemper = Me
         fo.ShowDialog()
+        fo.Dispose()
     End Sub
 
     Private Sub B_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Exit.Click

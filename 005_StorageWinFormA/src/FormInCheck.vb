@@ -101,12 +101,14 @@ Public Class FormInCheck
         f1.i = 0
         f1.FormCheck = Me
         f1.ShowDialog()
+        f1.Dispose()
     End Sub
 
     Private Sub B_Search_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Search.Click
         Dim f1 As New FormInCheckGoodsSearch
         f1.FormInCheck = Me
         f1.ShowDialog()
+        f1.Dispose()
     End Sub
 
     ''' <summary>
@@ -155,6 +157,7 @@ Public Class FormInCheck
                 f1.T_vol.Text = vol
                 f1.InCheck = Me
                 f1.ShowDialog()
+                f1.Dispose()
             End If
             mm = Nothing
         Catch ex As Exception
@@ -194,6 +197,7 @@ Public Class FormInCheck
             f1.initVol = CDbl(DataGrid1(DataGrid1.CurrentRowIndex, 8).ToString) * 1
             f1.FormInCheck = Me
             f1.ShowDialog()
+            f1.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

@@ -40,6 +40,7 @@ Public Class FormInCheckDetail
             Dim t As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
             t.a = Me
             t.ShowDialog()
+            t.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

@@ -121,6 +121,7 @@ Public Class FormInCheckGoodsSearch
             ' The picker gets this form as a before it is shown modally.
             fact.a = Me
             fact.ShowDialog()
+            fact.Dispose()
 
         Catch ex As Exception
             MsgBox(Err.Description)

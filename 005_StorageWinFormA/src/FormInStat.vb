@@ -118,6 +118,7 @@ Public Class FormInStat
             Dim f As New Base(PublicInfo.DTCustomerInfo, "Customer", "viewCustomer", "StorageCommonA.FormAddCustomer", "2", "", 4, 3, "费用对象")
             f.a = Me
             f.ShowDialog()
+            f.Dispose()
         Catch exp As Exception
             MsgBox(Err.Description)
         End Try

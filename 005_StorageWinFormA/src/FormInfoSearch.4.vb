@@ -235,6 +235,7 @@ Partial Public Class FormInfoSearch
             Dim tempForm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             tempForm.a = Me
             tempForm.ShowDialog()
+            tempForm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -246,6 +247,7 @@ Partial Public Class FormInfoSearch
             Dim tempForm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             tempForm.a = Me
             tempForm.ShowDialog()
+            tempForm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -257,6 +259,7 @@ Partial Public Class FormInfoSearch
             Dim tempForm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             tempForm.a = Me
             tempForm.ShowDialog()
+            tempForm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -268,6 +271,7 @@ Partial Public Class FormInfoSearch
             Dim tempForm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             tempForm.a = Me
             tempForm.ShowDialog()
+            tempForm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -279,6 +283,7 @@ Partial Public Class FormInfoSearch
             Dim tempform As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTGoodsTypeInfo, "GoodsType", "viewGoodsType", "StorageCommonA.FormAddGoodsType", "2", "3", 4, 3, "货物分类")
             tempform.a = Me
             tempform.ShowDialog()
+            tempform.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -322,6 +327,7 @@ Partial Public Class FormInfoSearch
             Dim tempForm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             tempForm.a = Me
             tempForm.ShowDialog()
+            tempForm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -334,6 +340,7 @@ Partial Public Class FormInfoSearch
             Dim tempForm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewuser", "StorageCommonA.FormAddUser", "2", "", 4, 3, "用户")
             tempForm.a = Me
             tempForm.ShowDialog()
+            tempForm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

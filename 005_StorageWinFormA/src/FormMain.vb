@@ -16,11 +16,13 @@ Public Class FormMain
     Private Sub MenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem6.Click
         Dim FormEx As New StorageCommonA.Base(DTUserInfo, "userinfo", "viewuser", "StorageCommonA.FormAddUser", "1", "1", 3, 4, "用户")
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem8.Click
         Dim FormEx As New StorageCommonA.Base(DTCustomerInfo, "customer", "viewcustomer", "StorageCommonA.FormAddCustomer", "1", "1", 5, 6, "客户")
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     ''' <summary>
@@ -268,11 +270,13 @@ Public Class FormMain
     Private Sub MenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
         Dim FormEx As New FormAccountInfo
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
         Dim FormEx As New FormAccount
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
@@ -286,42 +290,50 @@ Public Class FormMain
     Private Sub MenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem21.Click
         Dim FormEx As New StorageCommonA.Base(DTFeeTypeInfo, "FeeType", "viewFeeType", "StorageCommonA.FormFeeType", "1", "", 2, 4, "费用类型")
         FormEx.ShowDialog()
+        FormEx.Dispose()
 
     End Sub
 
     Private Sub MenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem29.Click
         Dim FormEx As FormInSearch = New FormInSearch
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem30.Click
         Dim FormEx As FormInCheck = New FormInCheck
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem31.Click
         Dim FormEx As FormInAttemper = New FormInAttemper
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem32.Click
         Dim FormEx As FormIn = New FormIn
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem33.Click
         Dim FormEx As FormOutSearch = New FormOutSearch
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem34.Click
         Dim FormEx As FormOutAttemper = New FormOutAttemper
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem35.Click
         Dim FormEx As FormOutCheck = New FormOutCheck
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
@@ -336,21 +348,25 @@ Public Class FormMain
     Private Sub MenuItem40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem40.Click
         Dim FormEx As FormOutLoad = New FormOutLoad
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem43.Click
         Dim FormEx As New FormCheckPlan
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         Dim FormEx As New FormPswEdit
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem11.Click
         Dim FormEx As New FormCheckManage
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -359,57 +375,68 @@ Public Class FormMain
     Private Sub MenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem12.Click
         Dim FormEx As New FormFeeManage
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
         Dim FormEx As New StorageCommonA.Base(DTGoodsTypeInfo, "GoodsType", "viewGoodsType", "StorageCommonA.FormAddGoodsType", "1", "", 1, 4, "货物分类")
         FormEx.ShowDialog()
+        FormEx.Dispose()
 
     End Sub
 
     Private Sub MenuItem38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim FormEx As New FormStorageStat
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem25.Click
         Dim FormEx As FormBatchLoad = New FormBatchLoad
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem14.Click
         Dim FormEx As New FormGoodsInStat
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem23.Click
         Dim FormEx As New FormInfoSearch
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem20.Click
         Dim FormEx As New WinformsB.FormDepotAdm
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem38_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem38.Click
         Dim FormEx As New FormInStat
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem16.Click
         Dim FormEx As New FormWarningSearch
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem36.Click
         Dim FormEx As New FormWarningInfo
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
         Dim FormEx As New StorageCommonA.Base(DTRateDayInfo, "RateDay", "viewRateDay", "StorageCommonA.FormRateDay", "1", "", 1, 4, "按天费率")
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
 End Class

@@ -99,12 +99,14 @@ Public Class FormOutAttemper
         FormOutAttemperSearch.flag = 1
         FormOutAttemperSearch.FormOutAttemper = Me
         FormOutAttemperSearch.ShowDialog()
+        FormOutAttemperSearch.Dispose()
     End Sub
     '导入出库申请单
     Private Sub B_UpLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_UpLoad.Click
         Dim FormOutUpLoad As New FormOutUpLoad
         FormOutUpLoad.OutAttemper = Me
         FormOutUpLoad.ShowDialog()
+        FormOutUpLoad.Dispose()
     End Sub
     Private Sub B_SelectIn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_SelectIn.Click
         Try
@@ -485,6 +487,7 @@ Public Class FormOutAttemper
             FormSpidGoods.initVol = CDbl(Me.DataGrid2.Item(Me.DataGrid2.CurrentRowIndex, 6).ToString) * 1
             FormSpidGoods.formOutSp = Me
             FormSpidGoods.ShowDialog()
+            FormSpidGoods.Dispose()
             If Not Me.DataGrid3.DataSource Is Nothing Then reshow()
         Catch ex As Exception
             MsgBox(Err.Description)
@@ -496,6 +499,7 @@ Public Class FormOutAttemper
         FormGoodsSearch.i = 2
         FormGoodsSearch.FormOutAttemper = Me
         FormGoodsSearch.ShowDialog()
+        FormGoodsSearch.Dispose()
     End Sub
 
     Private Sub B_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Exit.Click

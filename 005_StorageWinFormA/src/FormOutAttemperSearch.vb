@@ -76,6 +76,7 @@ Public Class FormOutAttemperSearch
 
             frmAddUI.a = Me
             frmAddUI.ShowDialog()
+            frmAddUI.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -88,6 +89,7 @@ Public Class FormOutAttemperSearch
 
             frmAddUI.a = Me
             frmAddUI.ShowDialog()
+            frmAddUI.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -101,6 +103,7 @@ Public Class FormOutAttemperSearch
 
             frmAddCustomer.a = Me
             frmAddCustomer.ShowDialog()
+            frmAddCustomer.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

@@ -146,6 +146,7 @@ Public Class FormOutCheck
         f1.i = 1
         f1.FormOutCheck = Me
         f1.ShowDialog()
+        f1.Dispose()
     End Sub
     Public Sub search(ByVal sql As String)
         Dim goodsdb As New StorageDataAccessA.GoodsDB
@@ -191,6 +192,7 @@ Public Class FormOutCheck
                 f1.T_vol.Text = vol
                 f1.OutCheck = Me
                 f1.ShowDialog()
+                f1.Dispose()
 
             End If
             mm = Nothing
@@ -233,6 +235,7 @@ Public Class FormOutCheck
             f1.initVol = CDbl(DataGrid1(DataGrid1.CurrentRowIndex, 8).ToString) * 1
             f1.FormOutCheck = Me
             f1.ShowDialog()
+            f1.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
 

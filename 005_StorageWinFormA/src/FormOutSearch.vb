@@ -50,6 +50,7 @@ Partial Public Class FormOutSearch
                 Exit Sub
             End If
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -136,6 +137,7 @@ Partial Public Class FormOutSearch
             Dim SearchForm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "人员")
             SearchForm.a = Me
             SearchForm.ShowDialog()
+            SearchForm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -147,6 +149,7 @@ Partial Public Class FormOutSearch
             Dim SearchForm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "人员")
             SearchForm.a = Me
             SearchForm.ShowDialog()
+            SearchForm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -159,6 +162,7 @@ Partial Public Class FormOutSearch
             Dim SearchForm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "人员")
             SearchForm.a = Me
             SearchForm.ShowDialog()
+            SearchForm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try
@@ -170,6 +174,7 @@ Partial Public Class FormOutSearch
             Dim SearchForm As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTCustomerInfo, "Customer", "viewCustomer", "StorageCommonA.FormAddCustomer", "1", "2", 3, 4, "货主")
             SearchForm.a = Me
             SearchForm.ShowDialog()
+            SearchForm.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)
         End Try

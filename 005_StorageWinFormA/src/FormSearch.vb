@@ -64,6 +64,7 @@ Partial Public Class FormSearch
             Dim frmBase As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTCustomerInfo, "Customer", "viewCustomer", "StorageCommonA.FormAddCustomer", "1", "2", 3, 4, "货主")
             frmBase.a = Me
             frmBase.ShowDialog()
+            frmBase.Dispose()
         Catch stre As Exception
             MsgBox(Err.Description)
         End Try
@@ -75,6 +76,7 @@ Partial Public Class FormSearch
             Dim frmBase As New StorageCommonA.Base(StorageCommonA.PublicInfo.DTUserInfo, "UserInfo", "viewUser", "StorageCommonA.FormAddUser", "2", "", 3, 4, "用户")
             frmBase.a = Me
             frmBase.ShowDialog()
+            frmBase.Dispose()
         Catch stre As Exception
             MsgBox(Err.Description)
         End Try

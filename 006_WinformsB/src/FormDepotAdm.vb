@@ -163,6 +163,7 @@ Public Class FormDepotAdm
         Dim FormEx As New FormCargoInfo
         FormEx.l_id.Text = CType(selLabel.Tag, DataRow)("id")
         FormEx.ShowDialog()
+        FormEx.Dispose()
     End Sub
 
     Private Sub MI_EditSalver_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MI_EditSalver.Click
