@@ -39,6 +39,7 @@ Public Class FormBatchLoad
             Dim C_code, C_Name, O_code, New_code, S_Type, Saler, Sold_Date, GoodsNumber As String
             For i As Integer = 0 To xsdate.Rows.Count - 1
                 oWeight = ""
+                oVolume = ""
                 oLPrice = ""
                 oSPrice = ""
                 oOtPrice = ""
@@ -61,7 +62,6 @@ Public Class FormBatchLoad
                 End If
                 ' Column 6 is checked for DBNull like the others, so an empty cell saves an empty
                 ' value.
-                oVolume = ""
                 If Not IsDBNull(xsdate.Rows(i).Item(6)) Then
                     oVolume = xsdate.Rows(i).Item(6)
                 End If
