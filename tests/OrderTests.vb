@@ -106,13 +106,16 @@ Public Class OrderTests
             f.B_save.PerformClick()
             f.T_weight.Text = "300"
             f.B_save.PerformClick()
-            Assert.Equal({"请选择货主", "请检查重量、体积、件数的输入", "保存成功"}, boxes.Texts)
+            ' Saved again from the same form, the new order is updated, not refused as a clash.
+            f.T_Value.Text = "6000"
+            f.B_save.PerformClick()
+            Assert.Equal({"请选择货主", "请检查重量、体积、件数的输入", "保存成功", "保存成功"}, boxes.Texts)
         End Using
         Assert.Equal({"未入库 Y30000001 C101 管理员"}, Rows("select Tag, BillNo, CompanyCode, InputPerson from StorageOrder"))
         Using boxes As New Dialogs, f As New FormAccountInfo
             f.ID = "1"
             f.Show()
-            Assert.Equal("DD001 C101/华联商贸 张三 按重量 10 2.5 300 5000 12/20/2026 09:30:00 01/10/2027 17:00:00 管理员",
+            Assert.Equal("DD001 C101/华联商贸 张三 按重量 10 2.5 300 6000 12/20/2026 09:30:00 01/10/2027 17:00:00 管理员",
                          String.Join(" ", f.T_OrderNo.Text, f.B_Customer.Text, f.T_Person.Text, f.t_FeeWay.Text, f.T_Amount.Text, f.T_vol.Text, f.T_weight.Text, f.T_Value.Text,
                                      f.DateEdit1.Text, f.TimeEdit1.Text, f.DateEdit2.Text, f.TimeEdit2.Text, f.B_Person.Text))
             f.Close()
@@ -274,19 +277,18 @@ Public Class OrderTests
             f.b_preview.PerformClick()
             Assert.Equal("3", f.T_Count.Text)
             Assert.Equal({"导入成功"}, Click(AddressOf f.B_LoadOrder.PerformClick))
-            ' An unknown customer stops the import at its row.
+            ' An unknown customer stops the import before any row is saved, and is named.
             Pick(f, f.B_OrderPathway, Sheet(OrderHead, "DD103,东方物流,按重量,5,50,1,100,2027-01-10,2027-01-20,李四,ok", "DD104,无此客户,按重量,5,50,1,100,2027-01-10,2027-01-20,李四,bad"))
             f.b_preview.PerformClick()
-            Assert.Equal({"导入文件内容格式有错误"}, Click(AddressOf f.B_LoadOrder.PerformClick))
+            Assert.Equal({"请检查以下客户名称： 无此客户/"}, Click(AddressOf f.B_LoadOrder.PerformClick))
         End Using
         Assert.Equal({"未入库 Y30000001 C101 按体积 20 4.5 500 8000 2026-12-22 10:00:00 2027-02-01 00:00:00 张三 one", "未入库 Y30000002 C102 按天数 30 6 600 9000 2027-01-05 00:00:00 2027-03-01 00:00:00 李四 two",
-                      "未入库 Y30000003 C102 按天数 3 0 0 0 2027-01-05 00:00:00 2027-03-01 00:00:00  ",
-                      "未入库 Y30000004 C102 按重量 5 1 50 100 2027-01-10 00:00:00 2027-01-20 00:00:00 李四 ok"},
+                      "未入库 Y30000003 C102 按天数 3 0 0 0 2027-01-05 00:00:00 2027-03-01 00:00:00  "},
                      Rows("select Tag, BillNo, CompanyCode, FeeWay, Amount, Vol, weight, GoodsValue, RArriveDate, InvalidationDate, SalePerson, Memo from StorageOrder"))
         Using boxes As New Dialogs, list As New FormAccount
             list.Show()
             list.B_ReShow.PerformClick()
-            Assert.Equal("DD101 DD102 DD105 DD103", Listed(list.DataGrid1, 2))
+            Assert.Equal("DD101 DD102 DD105", Listed(list.DataGrid1, 2))
         End Using
     End Sub
 

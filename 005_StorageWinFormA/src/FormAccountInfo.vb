@@ -82,8 +82,12 @@ Public Class FormAccountInfo
                 End If
             End If
             ' ID decides between insert and update: empty for a new order, the loaded id when
-            ' editing.
+            ' editing. A new order's id is read back once saved, so saving again updates it.
             bf.save(ID, State, _orderno, _billno, _customerid, _customername, _orderdate, _mblno, _amount, _vol, _weight, _indate, _outdate, _feeway, _memo, _userid, _realname)
+            If ID = "" Then
+                object_dt = New DBOP.DBOPA().search("select id from ViewOrder where Isdel = 0 and 委托号 = ?", _billno).Tables(0)
+                If object_dt.Rows.Count > 0 Then ID = CStr(object_dt.Rows(0).Item(0))
+            End If
             object_dt.Dispose()
         Catch ex As Exception
             MsgBox(Err.Description)

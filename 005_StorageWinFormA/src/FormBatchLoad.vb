@@ -12,7 +12,8 @@ Public Class FormBatchLoad
     End Sub
 
     ''' <summary>
-    ''' Saves each previewed order row. An error at any row jumps to the catch, and rows saved
+    ''' Saves each previewed order row once every row's customer is known; unknown names are
+    ''' listed and nothing is saved. Another error at any row jumps to the catch, and rows saved
     ''' before it stay saved.
     ''' </summary>
     Private Sub B_LoadOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_LoadOrder.Click
@@ -37,6 +38,16 @@ Public Class FormBatchLoad
             ' so a goods table is never read with order positions.
             xsdate = DataGrid1.DataSource
             Dim C_code, C_Name, O_code, New_code, S_Type, Saler, Sold_Date, GoodsNumber As String
+            Dim names As String = "请检查以下客户名称： "
+            For i As Integer = 0 To xsdate.Rows.Count - 1
+                If New DBOP.DBOPA().search("select id from [Customer] where Isdel=0 and CompanyName = ?", xsdate.Rows(i).Item(1)).Tables(0).Rows.Count = 0 Then
+                    names = names & xsdate.Rows(i).Item(1).ToString & "/"
+                End If
+            Next
+            If names <> "请检查以下客户名称： " Then
+                MsgBox(names)
+                Exit Sub
+            End If
             For i As Integer = 0 To xsdate.Rows.Count - 1
                 oWeight = ""
                 oVolume = ""
@@ -47,8 +58,7 @@ Public Class FormBatchLoad
                 Remark = ""
                 O_code = xsdate.Rows(i).Item(0)
                 C_Name = xsdate.Rows(i).Item(1)
-                ' An unknown customer name returns no rows, so Rows(0) throws and the catch shows
-                ' the format message. Doubled quotes keep the name inside the SQL literal.
+                ' Every name was found above. Doubled quotes keep the name inside the SQL literal.
                 C_code = C_CustomerDB.Infoview("CompanyCode", " and CompanyName='" & Replace(C_Name, "'", "''") & "'", "").Rows(0).Item(0)
                 GoodsNumber = xsdate.Rows(i).Item(2)
                 S_Type = xsdate.Rows(i).Item(3)
