@@ -227,18 +227,20 @@ Public Class InboundTests
 
     <Fact>
     Public Sub ScanOfUninspectedGoodsOrUnknownOperatorIsRefused()
+        Call New DBOP.DBOPA().Update("update Goods set InCheckFlag=1 where GoodsNo='G0001'")
         Using boxes As New Dialogs, f As New FormIn
             f.Show()
             f.B_pathway.Text = ScanFile("G0002|P01|999|2024-03-01 10:00:00")
             f.b_preview.PerformClick()
             Assert.Single(boxes.Texts)
             Assert.Equal("", f.T_total.Text)
-            f.B_pathway.Text = ScanFile("G0002|P01|100|2024-03-01 10:00:00")
+            ' The uninspected G0002 stops the whole batch and is named; G0001 before it stays out too.
+            f.B_pathway.Text = ScanFile("G0001|P01|100|2024-03-01 10:00:00", "G0002|P01|100|2024-03-01 10:00:00")
             f.b_preview.PerformClick()
             f.B_upload.PerformClick()
-            Assert.Equal("请检查扫描物品", boxes.Texts(1))
+            Assert.Equal("请检查扫描物品：G0002", boxes.Texts(1))
         End Using
-        Assert.Equal({"未入库 0"}, Goods("GoodsState,InFlag", "GoodsNo='G0002'"))
+        Assert.Equal({"未入库 0", "未入库 0"}, Goods("GoodsState,InFlag", "GoodsNo in ('G0001','G0002')"))
         Assert.Equal({"未入库"}, Rows("select Tag from StorageOrder where OrderNo='A001'"))
     End Sub
 End Class

@@ -153,13 +153,20 @@ Public Class FormIn
                 Exit Sub
             End If
             dt = DG.DataSource
+            ' Every row must match before any is booked, so a row that does not stops the whole
+            ' batch and is named.
+            For i = 0 To dt.Rows.Count - 1
+                If New DBOP.DBOPA().search("select id from ViewGoods where Isdel = 0 and 货物编号 = ? and 入库检验状态=1 and 入库状态=0", dt.Rows(i).Item(0)).Tables(0).Rows.Count = 0 Then
+                    MsgBox("请检查扫描物品：" & dt.Rows(i).Item(0))
+                    Exit Sub
+                End If
+            Next
             For i = 0 To dt.Rows.Count - 1
                 GoodsNo = dt.Rows(i).Item(0)
                 GroupNo = dt.Rows(i).Item(1)
                 Indate = dt.Rows(i).Item(3)
                 InPerson = dt.Rows(i).Item(2)
-                ' Only goods that passed inspection and are not yet in stock match. If none match,
-                ' Rows(0) throws, and rows booked earlier in this loop stay updated.
+                ' Only goods that passed inspection and are not yet in stock match, as checked above.
                 dt2 = gd.Infoview("委托号,订单编号", "and 货物编号='" + Replace(GoodsNo, "'", "''") + "' and 入库检验状态=1 and 入库状态=0", "")
                 BillNo = dt2.Rows(0).Item(0)
                 OrderNo = dt2.Rows(0).Item(1)
