@@ -251,15 +251,18 @@ Public Class OutboundTests
         db.Update("insert into Goods (OrderNo, BillNo, GoodsNo, Weight, StorageNo, InFlag, InDate) values ('O1','B5','G002',40,'P01',1,?)", outAt.AddDays(-15))
         ' G005 of O2 has stayed 30 days, the end of the day band 10-30.
         db.Update("insert into Goods (OrderNo, BillNo, GoodsNo, StorageNo, InFlag, InDate) values ('O2','B6','G005','P01',1,?)", outAt.AddDays(-30))
-        db.Update("update Goods set GoodsState='已出库检验', SortFlag=1, OutCheckFlag=1 where BillNo in ('B2','B3','B5','B6')")
+        ' G006 is scanned on a pallet not on file, and G007's owner has no rates: both are skipped.
+        db.Update("insert into StorageOrder (OrderNo, BillNo, CompanyName, FeeWay) values ('O3','W3','丙公司','按重量')")
+        db.Update("insert into Goods (OrderNo, BillNo, GoodsNo, StorageNo, InFlag, InDate) values ('O1','B7','G006','P01',1,?),('O3','B8','G007','P01',1,?)", outAt.AddDays(-15), outAt.AddDays(-15))
+        db.Update("update Goods set GoodsState='已出库检验', SortFlag=1, OutCheckFlag=1 where BillNo in ('B2','B3','B5','B6','B7','B8')")
         db.Update("update Goods set GoodsState='已出库', OutFlag=1 where BillNo='B4'")
         Dim file As String = IO.Path.GetTempFileName()
-        IO.File.WriteAllLines(file, {"G005", "G003", "G002", "X999"}.Select(Function(g) g.PadRight(20) & "P01".PadRight(10) & "100".PadRight(10) & outAt.ToString("yyyy-MM-dd HH:mm:ss").PadRight(20)))
+        IO.File.WriteAllLines(file, {"G005 P01", "G003 P01", "G002 P01", "X999 P01", "G006 P99", "G007 P01"}.Select(Function(l) l.Split(" "c)).Select(Function(g) g(0).PadRight(20) & g(1).PadRight(10) & "100".PadRight(10) & outAt.ToString("yyyy-MM-dd HH:mm:ss").PadRight(20)))
         Using f As FormOutLoad = Shown(Of FormOutLoad)(), boxes As New Dialogs
             f.b_preview.PerformClick()
             f.B_pathway.Text = file
             f.b_preview.PerformClick()
-            Assert.Equal("G005 G003 G002 X999", Col(f.DG, "货物编号"))
+            Assert.Equal("G005 G003 G002 X999 G006 G007", Col(f.DG, "货物编号"))
             ' G002 matches two records: 货物信息 opens and B5 is chosen.
             boxes.OnForm = Sub(x)
                 Dim d As FormDetail = x, t As DataTable = d.DG.DataSource
@@ -267,13 +270,13 @@ Public Class OutboundTests
                 d.GetType().GetMethod("DG_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, {Nothing, EventArgs.Empty})
             End Sub
             f.B_upload.PerformClick()
-            Assert.Equal({"路径不能为空", "请检查扫描文件及待出库货物", "下架出库操作完成"}, boxes.Texts)
+            Assert.Equal({"路径不能为空", "请检查扫描文件及待出库货物", "请检查扫描文件及待出库货物", "请检查扫描文件及待出库货物", "下架出库操作完成"}, boxes.Texts)
         End Using
         ' 30 days: 按天数 10 x 1 + 20 x 2; 15 days: 10 x 1 + 5 x 2 from the day bands; 按重量 15 x 0.5 x 40 kg.
         Assert.Equal({"Z1 B6 库存费 乙公司 50 新录入", "Z2 B3 库存费 乙公司 20 新录入", "Z3 B5 库存费 甲公司 300 新录入"}, Rows("select AccountNo, BillNo, FeeType, FeeObject, Credit, Tag from Fee order by Id"))
         Dim shipped As String = " 已出库 1 C1 管理员 " & outAt.ToString("yyyy-MM-dd HH:mm:ss") & " 0"
         Assert.Equal({"B3" & shipped, "B5" & shipped, "B6" & shipped}, Rows("select BillNo, GoodsState, OutFlag, OutNo, OutPerson, OutDate, OutDifFlag from Goods where OutNo<>'' order by Id"))
         Assert.Equal({"P01 0", "P02 1"}, Rows("select SalverNo, Num from SalverInfo"))
-        Assert.Equal({"O1 部分已出库", "O2 已全部出库"}, Rows("select OrderNo, Tag from StorageOrder"))
+        Assert.Equal({"O1 部分已出库", "O2 已全部出库", "O3 "}, Rows("select OrderNo, Tag from StorageOrder"))
     End Sub
 End Class

@@ -194,14 +194,20 @@ Public Class FormOutLoad
                 Dim OutContainer As DataTable
                 Dim newstock As Integer
                 OutContainer = fs.Infoview("*", "and 托盘号='" + Replace(pallet_No, "'", "''") + "'", "")
-                ' Column 4 of the pallet row holds its stock, which drops by one per shipped item.
-                newstock = CInt(OutContainer.Rows(0)(4))
-                newstock = newstock - 1
-                fs.update(newstock, pallet_No)
                 ConmanyId = CStr(tempdt.Rows(0)(0))
                 feeWayID = CStr(tempdt.Rows(0)(1))
                 '得到费率信息
                 ratedt = fc.Infoview("ratew,ratev,ratet,rateday", "and [CompanyName]='" + Replace(ConmanyId, "'", "''") + "'", "")
+                ' A pallet or an owner's rates not on file skip the row as above, before anything
+                ' is written.
+                If OutContainer.Rows.Count = 0 Or ratedt.Rows.Count = 0 Then
+                    MsgBox("请检查扫描文件及待出库货物")
+                    Continue For
+                End If
+                ' Column 4 of the pallet row holds its stock, which drops by one per shipped item.
+                newstock = CInt(OutContainer.Rows(0)(4))
+                newstock = newstock - 1
+                fs.update(newstock, pallet_No)
 
                 IN_date = CDate(containerdt.Rows(0)(0))
                 ' Whole days between entry and the scanned out time. Leaving on the day of entry
