@@ -277,6 +277,7 @@ Public Class FormCheckPlan
         ' each sheet column.
         dtdatagrid = Me.DataGrid1.DataSource
         If Me.DataGrid1.VisibleRowCount = 0 Then
+            objapp.Quit()
             Exit Sub
         Else
             Dim objbook As Excel.Workbook
@@ -284,7 +285,12 @@ Public Class FormCheckPlan
             If CheckBaseInfoDB.Infoview("盘点状态", " and 盘点号='" & Replace(T_CheckNo.Text, "'", "''") & "'", "").Rows(0).Item(0) = "已完成盘点" Then
                 ' The templates are read from the application folder. Header values go in row 3,
                 ' and grid row k goes to sheet row k+5, so the first line is on row 5.
-                objbook = objapp.Workbooks.Open("" & Application.StartupPath & "\CheckFinish.xls")
+                Try
+                    objbook = objapp.Workbooks.Open("" & Application.StartupPath & "\CheckFinish.xls")
+                Catch ex As Exception
+                    objapp.Quit()
+                    Throw
+                End Try
                 objsheet = objbook.ActiveSheet()
                 objsheet.Cells(3, 2) = T_CheckNo.Text
                 objsheet.Cells(3, 5) = t_CheckPerson.Text
@@ -303,7 +309,12 @@ Public Class FormCheckPlan
             Else
                 ' The plan template gets only name and model, leaving the count columns for hand
                 ' entry.
-                objbook = objapp.Workbooks.Open("" & Application.StartupPath & "\CheckPlan.xls")
+                Try
+                    objbook = objapp.Workbooks.Open("" & Application.StartupPath & "\CheckPlan.xls")
+                Catch ex As Exception
+                    objapp.Quit()
+                    Throw
+                End Try
                 objsheet = objbook.ActiveSheet()
                 objsheet.Cells(3, 2) = T_CheckNo.Text
                 objsheet.Cells(3, 4) = t_CheckPerson.Text

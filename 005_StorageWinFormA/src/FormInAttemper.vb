@@ -682,7 +682,13 @@ Public Class FormInAttemper
         If Me.DataGrid4.VisibleRowCount = 0 Then Exit Sub
         Dim app As New Excel.ApplicationClass  '创建组件对象
         Dt = Me.DataGrid4.DataSource
-        Dim wk As Excel.Workbook = app.Workbooks.Open("" & Application.StartupPath & "\InAttemper.xls")  '打开组件一张工作簿
+        Dim wk As Excel.Workbook
+        Try
+            wk = app.Workbooks.Open("" & Application.StartupPath & "\InAttemper.xls")  '打开组件一张工作簿
+        Catch ex As Exception
+            app.Quit()
+            Throw
+        End Try
         Dim st As Excel.Worksheet = wk.ActiveSheet  '获得活动的工作表  '做任何操作
         ' Template rows 1 to 3 are left as they are, and DataTable row 0 goes to sheet row 4. The
         ' item indexes assume the 21-column layout, e.g. 库位号 (8) goes in column A and 调度号 (19) in

@@ -379,9 +379,15 @@ Partial Public Class FormInfoSearch
         Dim excelapp As New Excel.Application()
         '关联的工作簿
         t = CType(Me.DataGrid1.DataSource, DataTable)
-        ' The template must sit next to the executable. A missing file throws here, and this
-        ' handler has no Try block.
-        Dim workbook As Excel.Workbook = excelapp.Workbooks.Open("" & Application.StartupPath & "\" & "InAttemper.xls")
+        ' The template must sit next to the executable. A missing file throws here, after Excel
+        ' is quit.
+        Dim workbook As Excel.Workbook
+        Try
+            workbook = excelapp.Workbooks.Open("" & Application.StartupPath & "\" & "InAttemper.xls")
+        Catch ex As Exception
+            excelapp.Quit()
+            Throw
+        End Try
         '关联的工作表
         Dim worksheet As Excel.Worksheet = CType(workbook.ActiveSheet, Excel.Worksheet)
 

@@ -57,7 +57,13 @@ Public Class FormOutAttemper
             dt = Me.DataGrid3.DataSource
             Dim m, n As Integer
             ' Needs the new.xls template in the application's startup folder.
-            Dim book As Excel.Workbook = app.Workbooks.Open("" & System.Windows.Forms.Application.StartupPath & "\new.xls")
+            Dim book As Excel.Workbook
+            Try
+                book = app.Workbooks.Open("" & System.Windows.Forms.Application.StartupPath & "\new.xls")
+            Catch ex As Exception
+                app.Quit()
+                Throw
+            End Try
             Dim sheet As Excel.Worksheet = book.ActiveSheet
             ' Sheet rows 1–4 belong to the template header, so data starts at row 5. Column 0 (id)
             ' is skipped, and grid column n+1 goes to sheet column n+1.
