@@ -149,6 +149,15 @@ Public Class AnalysisTests
                 Found(f, Span(f.InputDate1, f.InputDate2, D(11, 1)))})
             Found(f, Sub() f.T_BillNo.Text = "Y0002")
             f.B_PrintInAttemper.PerformClick()
+            ' 移除所选 takes out the row selected in the sorted grid, not the table's row at its place.
+            Found(f, Sub() Return)
+            Dim shown As DataView = CType(f.DataGrid1.DataSource, DataTable).DefaultView
+            shown.Sort = "id DESC"
+            Dim top As String = CStr(shown(0)("id"))
+            f.DataGrid1.Select(0)
+            f.SimpleButton2.PerformClick()
+            Assert.Equal(4, shown.Count)
+            Assert.DoesNotContain(top, Rows(f.DataGrid1, "id"))
         End Using
         Assert.Equal(4, printed.Length)
         Assert.Equal("K01/P02/30000002/Y0002//雪碧///20/50/2/D0003/管理员", printed(3))
