@@ -302,6 +302,11 @@ Public Class OrderTests
             f.b_preview1.PerformClick()
             Assert.Equal("2", f.T_Count1.Text)
             Assert.Equal({"导入成功", "请检查以下订单编号： DD999/"}, Click(AddressOf f.B_LoadGoods.PerformClick))
+            ' A row with an empty cell stops the import before the good row above it is saved.
+            Pick(f, f.B_GoodsPathway, Sheet(GoodsHead, "DD101,G104,果汁,食品,饮料,5,件,50,1,1,1,1,XH-4,黄,YS-4,广州,纸箱,12,2026-11-01",
+                "DD101,G105,汽水,食品,饮料,5,件,,1,1,1,1,XH-5,绿,YS-5,广州,纸箱,12,2026-11-01"))
+            f.b_preview1.PerformClick()
+            Assert.Equal({"导入文件内容格式有错误"}, Click(AddressOf f.B_LoadGoods.PerformClick))
         End Using
         Assert.Equal({"Y7 未入库 G101 饮料 10 件 200 2 1 2 3 XH-1 红 YS-1 广州 纸箱 12 2026-11-01 00:00:00"},
                      Rows("select BillNo, GoodsState, GoodsNo, GoodsType2, Amount, Units, Weight, vol, Length, Width, Height, Type, Color, Mode, ProducePlace, Packaging, ShelfLife, ProduceDate from Goods"))

@@ -127,14 +127,21 @@ Public Class FormBatchLoad
             Dim Creator As String
             Dim url As String = "请检查以下订单编号： "
             dtGoods = DataGrid1.DataSource
+            ' An empty cell, or a count or weight that is not a number, would stop the import
+            ' partway, so every row is checked before any is saved.
+            For Each r As DataRow In dtGoods.Rows
+                If Array.IndexOf(r.ItemArray, DBNull.Value) >= 0 OrElse Not (IsNumeric(r(5)) And IsNumeric(r(7)) And IsNumeric(r(8))) Then
+                    MsgBox("导入文件内容格式有错误")
+                    Exit Sub
+                End If
+            Next
             For i As Integer = 0 To dtGoods.Rows.Count - 1
                 Order_Code = dtGoods.Rows(i).Item(0)
                 GoodsNumber = dtGoods.Rows(i).Item(1)
                 GoodsName = dtGoods.Rows(i).Item(2)
                 S_Type = dtGoods.Rows(i).Item(3)
                 Goods_Type = dtGoods.Rows(i).Item(4)
-                ' Input_num, Store_Num and Weight are Double. An empty or non-numeric cell throws,
-                ' and the catch stops the whole import.
+                ' Input_num, Store_Num and Weight are Double; the cells were checked as numbers above.
                 Input_num = dtGoods.Rows(i).Item(5)
                 Unit = dtGoods.Rows(i).Item(6)
                 Store_Num = dtGoods.Rows(i).Item(7)
